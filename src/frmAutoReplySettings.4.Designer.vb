@@ -1,0 +1,4 @@
+Partial Class frmAutoReplySettings
+    Inherits System.Windows.Forms.Form
+
+End Class
