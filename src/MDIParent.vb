@@ -683,11 +683,11 @@ Partial Public Class MDIParent
         ' that location.
         System.Diagnostics.Process.Start(AppPath & "\Resources\EmbededWeb\BrasatixServer.exe")        '//////////////// exe run
     End Sub
-    Private Sub cmdAutoReplyEntry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdAutoReplyEntry_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAutoReplyEntry.Click
         mnuautoentries_Click(sender, e)
     End Sub
 
-    Private Sub DeleteAReplyEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteAReplyEntryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteAReplyEntryToolStripMenuItem.Click
         Dim rtn As String
         rtn = MessageBox.Show("Are You Sure Want To Delete All Records From Auto Reply?", "Delete", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         If rtn = DialogResult.Yes Then
@@ -696,6 +696,100 @@ Partial Public Class MDIParent
         End If
         Call RefreshCaption()
     End Sub
+
+#Region "Navigation"
+    Private Sub MDIParent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ObjMDI = Me
+        Call RefreshCaption()
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Call RefreshCaption()
+    End Sub
+
+    ''' <summary>
+    ''' The single-instance pattern of the handlers above: a closed (disposed) window is built
+    ''' again, an open one is brought to the front.
+    ''' </summary>
+    Private Sub ShowChild(Of T As {Form, New})(ByRef holder As T)
+        If IsNothing(holder) OrElse holder.IsDisposed Then
+            holder = New T
+            holder.MdiParent = Me
+        End If
+        holder.Show()
+        holder.BringToFront()
+    End Sub
+
+    Private Sub cmdinbox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdinbox.Click, inboxtool.Click
+        ShowChild(ObjInbox)
+    End Sub
+
+    Private Sub cmdoutbox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdoutbox.Click, outboxtool.Click
+        ShowChild(ObjOutbox)
+    End Sub
+
+    Private Sub cmdsent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsent.Click, senttool.Click
+        ShowChild(ObjSent)
+    End Sub
+
+    ''' <summary>The Failure window is the default instance, whose timer Start Resend drives.</summary>
+    Private Sub cmdfailure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdfailure.Click, failuretool.Click
+        frmFailure.MdiParent = Me
+        frmFailure.Show()
+        frmFailure.BringToFront()
+    End Sub
+
+    Private Sub cmdcompose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcompose.Click, mnucompose.Click
+        ShowChild(ObjCompose)
+    End Sub
+
+    Private Sub cmdcontact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcontact.Click, contacttool.Click
+        ShowChild(ObjContacts)
+    End Sub
+
+    Private Sub cmdgroup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdgroup.Click, grouptool.Click
+        ShowChild(ObjGroups)
+    End Sub
+
+    Private Sub cmdschedule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdschedule.Click, mnuschentries.Click
+        ShowChild(ObjSchedule)
+    End Sub
+
+    Private Sub mnuallowed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuallowed.Click
+        ShowChild(ObjAllowed)
+    End Sub
+
+    Private Sub mnunotallowed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnunotallowed.Click
+        ShowChild(ObjNotAllowed)
+    End Sub
+
+    Private Sub mnutemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnutemplate.Click
+        ShowChild(ObjTemplate)
+    End Sub
+
+    Private Sub mnukeyword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnukeyword.Click
+        ShowChild(ObjKeywords)
+    End Sub
+
+    Private Sub mnuautoentries_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuautoentries.Click
+        ShowChild(ObjReplyDetails)
+    End Sub
+
+    Private Sub mnuexit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuexit.Click
+        Application.Exit()
+    End Sub
+
+    ''' <summary>The counterpart of StopForwarder: forwarding runs in the pass over each received message.</summary>
+    Sub StartForwarder()
+        StatusStrip.Items(2).Text = "Forwarder Started....."
+        mnustartforward.Enabled = False
+        startforwardtool.Enabled = False
+        mnustopforward.Enabled = True
+        stopforwardtool.Enabled = True
+        GForward = True
+    End Sub
+#End Region
 
 #Region "StartStopResend"
     ''' <summary>

@@ -413,8 +413,8 @@ Public Class frmFailure
             ' The pickers are set before the boxes are cleared. Setting a picker can raise
             ' ValueChanged, which copies its text into txtdtfrom/txtdtto, so clearing afterwards
             ' leaves the boxes empty.
-            dtpfrom.Text = Now
-            dtpto.Text = Now
+            dtpfrom.Value = Now
+            dtpto.Value = Now
             txtdtfrom.Clear()
             txtdtto.Clear()
             txtmobile.Clear()
@@ -443,8 +443,8 @@ Public Class frmFailure
 
     Private Sub cmdreset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdreset.Click
         ' As in serachtool_Click, the pickers are reset first so the Clear calls below run last.
-        dtpfrom.Text = Now
-        dtpto.Text = Now
+        dtpfrom.Value = Now
+        dtpto.Value = Now
         txtdtfrom.Clear()
         txtdtto.Clear()
         txtmobile.Clear()

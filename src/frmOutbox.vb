@@ -331,8 +331,8 @@ Public Class frmOutbox
         If Panel1.Visible = False Then
             ' Setting the picker's Text raises ValueChanged, which copies the date into txtdtfrom.
             ' The Clear calls after it must stay after it, so the date boxes start empty.
-            dtpfrom.Text = Now
-            dtpto.Text = Now
+            dtpfrom.Value = Now
+            dtpto.Value = Now
             txtdtfrom.Clear()
             txtdtto.Clear()
             txtmobile.Clear()
@@ -361,8 +361,8 @@ Public Class frmOutbox
     End Sub
 
     Private Sub cmdreset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdreset.Click
-        dtpfrom.Text = Now
-        dtpto.Text = Now
+        dtpfrom.Value = Now
+        dtpto.Value = Now
         txtdtfrom.Clear()
         txtdtto.Clear()
         txtmobile.Clear()

@@ -1,0 +1,46 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>Points the program at a new database made from its schema, and makes its main window.</summary>
+Module TestDb
+    Sub NewDatabase()
+        AppPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c, "\"c)
+        ConStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(Path.GetTempPath(), "lanroren-" & Guid.NewGuid().ToString("N") & ".db")
+        InCount = 20 : OutCount = 20 : SentCount = 20 : FailCount = 20 : DailyCount = 100
+        ChannelStr = "Channel1,Channel2" : MobileFormat = "" : ThruInternet = False
+        OpenDatabase()
+        If ObjMDI Is Nothing Then ObjMDI = New MDIParent
+    End Sub
+
+    ''' <summary>A command of the program's OleDb (the name is System.Data's too, so it is made by type).</summary>
+    Function Command(ByVal sql As String, Optional ByVal connection As Object = Nothing) As Object
+        Return Activator.CreateInstance(GetType(MDIParent).Assembly.GetType("System.Data.OleDb.OleDbCommand"), sql, If(connection, con))
+    End Function
+
+    Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+        Dim c As Object = Command(sql)
+        For Each v As Object In values
+            c.Parameters.AddWithValue("?", v)
+        Next
+        c.ExecuteNonQuery()
+    End Sub
+
+    Function Scalar(ByVal sql As String) As Object
+        Return Command(sql).ExecuteScalar()
+    End Function
+
+    ''' <summary>Shows a window and raises its Activated, as focus does (Xvfb has no window manager to give it).</summary>
+    Sub Open(ByVal f As Form)
+        f.Show()
+        f.GetType().GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Lets the window's events run.</summary>
+    Sub Pump()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Next
+    End Sub
+End Module
