@@ -702,6 +702,14 @@ Partial Public Class MDIParent
         ObjMDI = Me
         Call RefreshCaption()
         Timer1.Enabled = True
+        ' Lines, readers and writers that were running when the program ended start again.
+        com = New OleDb.OleDbCommand("select * from autostart", con)
+        dr = com.ExecuteReader
+        dr.Read()
+        For x = 1 To 20
+            If dr("StartSMS" & x) = True Then StartLine(x, True)
+        Next
+        dr.Close()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

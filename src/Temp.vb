@@ -2,10 +2,6 @@ Public Class frmCompose
     Inherits PlainWindow
     Friend txtmobileno As New TextBox, txtsms1 As New TextBox
 End Class
-Public Class frmDetectDevices
-    Inherits PlainWindow
-    Friend cmdnext As New Button
-End Class
 Public Class frmAutoreply
     Inherits PlainWindow
 End Class
@@ -16,12 +12,6 @@ Public Class frmSettings1
     Inherits PlainWindow
 End Class
 Public Class frmOutboxDirectory
-    Inherits PlainWindow
-End Class
-Public Class Dialog1
-    Inherits PlainWindow
-End Class
-Public Class Dialog2
     Inherits PlainWindow
 End Class
 Public Class frmSent

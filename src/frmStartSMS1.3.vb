@@ -28,7 +28,7 @@ Partial Public Class frmStartSMS1
         ' Load reads the file from disk, and a missing or unreadable image throws here. In that
         ' case the label below is not reset, but the database and flag changes above are already
         ' done.
-        PBSignal16.Load(AppPath & "\Resources\Signal_strength_0.png")
+        PBSignal16.Load(AppPath & "/Resources/Signal_strength_0.png")
         ' "(Mobile No)" is the placeholder shown while no number is attached to the line.
         lblmobno16.Text = "(Mobile No)"
     End Sub
@@ -45,7 +45,7 @@ Partial Public Class frmStartSMS1
 
         thrSMSCall(17) = Nothing
 
-        PBSignal17.Load(AppPath & "\Resources\Signal_strength_0.png")
+        PBSignal17.Load(AppPath & "/Resources/Signal_strength_0.png")
         lblmobno17.Text = "(Mobile No)"
     End Sub
 
@@ -60,7 +60,7 @@ Partial Public Class frmStartSMS1
 
         thrSMSCall(18) = Nothing
 
-        PBSignal18.Load(AppPath & "\Resources\Signal_strength_0.png")
+        PBSignal18.Load(AppPath & "/Resources/Signal_strength_0.png")
         lblmobno18.Text = "(Mobile No)"
     End Sub
 
@@ -74,7 +74,7 @@ Partial Public Class frmStartSMS1
         SMSflag(19) = True
 
         thrSMSCall(19) = Nothing
-        PBSignal19.Load(AppPath & "\Resources\Signal_strength_0.png")
+        PBSignal19.Load(AppPath & "/Resources/Signal_strength_0.png")
         lblmobno19.Text = "(Mobile No)"
     End Sub
 
@@ -89,7 +89,7 @@ Partial Public Class frmStartSMS1
 
         thrSMSCall(20) = Nothing
 
-        PBSignal20.Load(AppPath & "\Resources\Signal_strength_0.png")
+        PBSignal20.Load(AppPath & "/Resources/Signal_strength_0.png")
         lblmobno20.Text = "(Mobile No)"
     End Sub
 
@@ -121,7 +121,7 @@ Partial Public Class frmStartSMS1
             SMSflag(11) = True
 
             thrSMSCall(11) = Nothing
-            PBSignal11.Load(AppPath & "\Resources\Signal_strength_0.png")
+            PBSignal11.Load(AppPath & "/Resources/Signal_strength_0.png")
             lblmobno11.Text = "(Mobile No)"
 
         End If
@@ -133,7 +133,7 @@ Partial Public Class frmStartSMS1
             SMSflag(12) = True
 
             thrSMSCall(12) = Nothing
-            PBSignal12.Load(AppPath & "\Resources\Signal_strength_0.png")
+            PBSignal12.Load(AppPath & "/Resources/Signal_strength_0.png")
             lblmobno12.Text = "(Mobile No)"
         End If
         If Not cmdstart13.Enabled = True Then
@@ -144,7 +144,7 @@ Partial Public Class frmStartSMS1
             SMSflag(13) = True
 
             thrSMSCall(13) = Nothing
-            PBSignal13.Load(AppPath & "\Resources\Signal_strength_0.png")
+            PBSignal13.Load(AppPath & "/Resources/Signal_strength_0.png")
             lblmobno13.Text = "(Mobile No)"
         End If
         If Not cmdstart14.Enabled = True Then
@@ -155,7 +155,7 @@ Partial Public Class frmStartSMS1
             SMSflag(14) = True
 
             thrSMSCall(14) = Nothing
-            PBSignal14.Load(AppPath & "\Resources\Signal_strength_0.png")
+            PBSignal14.Load(AppPath & "/Resources/Signal_strength_0.png")
             lblmobno14.Text = "(Mobile No)"
         End If
         If Not cmdstart15.Enabled = True Then
@@ -166,7 +166,7 @@ Partial Public Class frmStartSMS1
             SMSflag(15) = True
 
             thrSMSCall(15) = Nothing
-            PBSignal15.Load(AppPath & "\Resources\Signal_strength_0.png")
+            PBSignal15.Load(AppPath & "/Resources/Signal_strength_0.png")
             lblmobno15.Text = "(Mobile No)"
         End If
         If Not cmdstart16.Enabled = True Then
@@ -177,7 +177,7 @@ Partial Public Class frmStartSMS1
             SMSflag(16) = True
 
             thrSMSCall(16) = Nothing
-            PBSignal16.Load(AppPath & "\Resources\Signal_strength_0.png")
+            PBSignal16.Load(AppPath & "/Resources/Signal_strength_0.png")
             lblmobno16.Text = "(Mobile No)"
         End If
         If Not cmdstart17.Enabled = True Then
@@ -188,7 +188,7 @@ Partial Public Class frmStartSMS1
             SMSflag(17) = True
 
             thrSMSCall(17) = Nothing
-            PBSignal17.Load(AppPath & "\Resources\Signal_strength_0.png")
+            PBSignal17.Load(AppPath & "/Resources/Signal_strength_0.png")
             lblmobno17.Text = "(Mobile No)"
         End If
         If Not cmdstart18.Enabled = True Then
@@ -199,7 +199,7 @@ Partial Public Class frmStartSMS1
             SMSflag(18) = True
 
             thrSMSCall(18) = Nothing
-            PBSignal18.Load(AppPath & "\Resources\Signal_strength_0.png")
+            PBSignal18.Load(AppPath & "/Resources/Signal_strength_0.png")
             lblmobno18.Text = "(Mobile No)"
         End If
         If Not cmdstart19.Enabled = True Then
@@ -210,7 +210,7 @@ Partial Public Class frmStartSMS1
             SMSflag(19) = True
 
             thrSMSCall(19) = Nothing
-            PBSignal19.Load(AppPath & "\Resources\Signal_strength_0.png")
+            PBSignal19.Load(AppPath & "/Resources/Signal_strength_0.png")
             lblmobno19.Text = "(Mobile No)"
 
         End If
@@ -223,7 +223,7 @@ Partial Public Class frmStartSMS1
 
             thrSMSCall(20) = Nothing
 
-            PBSignal20.Load(AppPath & "\Resources\Signal_strength_0.png")
+            PBSignal20.Load(AppPath & "/Resources/Signal_strength_0.png")
             lblmobno20.Text = "(Mobile No)"
 
         End If
