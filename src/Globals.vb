@@ -64,7 +64,7 @@ Module Globals
     '---------------------------Flags and settings ---------------------------
     Public Search, GForward, autoreplyflag As Boolean
     Public dOutFlag, WebReadFlag, InboxDirFlag As Boolean
-    Public StartReadWeb, StartInboxDir As Boolean
+    Public StartReadWeb, StartInboxDir, StartAutoReply, StartSchedule As Boolean
     Public ThruInternet As Boolean
     Public MobileFormat As String = ""
     Public InCount, OutCount, SentCount, FailCount, DailyCount As Integer
@@ -95,6 +95,27 @@ Module Globals
             com = New OleDbCommand(File.ReadAllText(AppPath & "\Data\schema.sql"), con)
             com.ExecuteNonQuery()
         End If
+    End Sub
+
+    ''' <summary>Puts one Pending message into the outbox, as the other producers do (GNo, a con1 transaction, FindNextANo).</summary>
+    Sub QueueOutbox(ByVal mobile As String, ByVal message As String, ByVal channel As String, ByVal priority As Integer)
+        Dim c As OleDbCommand
+        SyncLock GNo
+            trans = con1.BeginTransaction(IsolationLevel.ReadCommitted)
+            Try
+                c = New OleDbCommand("insert into outbox values(" & FindNextANo("outbox") & ",?,?,?,?,?,'Pending',0)", con1, trans)
+                c.Parameters.AddWithValue("@mobileno", mobile)
+                c.Parameters.AddWithValue("@message", message)
+                c.Parameters.AddWithValue("@createddttime", Now)
+                c.Parameters.AddWithValue("@channel", channel)
+                c.Parameters.AddWithValue("@priority", priority)
+                c.ExecuteNonQuery()
+                trans.Commit()
+            Catch ex As Exception
+                trans.Rollback()
+                Throw
+            End Try
+        End SyncLock
     End Sub
 
     ''' <summary>Doubles the single quotes of a value put inside a '...' SQL literal.</summary>

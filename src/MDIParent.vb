@@ -700,6 +700,15 @@ Partial Public Class MDIParent
 #Region "Navigation"
     Private Sub MDIParent_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ObjMDI = Me
+        ' Everything starts stopped: only the start items are offered.
+        mnustopauto.Enabled = False
+        stopautotool.Enabled = False
+        mnustopsch.Enabled = False
+        stopschtool.Enabled = False
+        mnustopforward.Enabled = False
+        stopforwardtool.Enabled = False
+        StopResend.Enabled = False
+        mnustopincoming.Enabled = False
         Call RefreshCaption()
         Timer1.Enabled = True
         ' Lines, readers and writers that were running when the program ended start again.
@@ -709,10 +718,15 @@ Partial Public Class MDIParent
         For x = 1 To 20
             If dr("StartSMS" & x) = True Then StartLine(x, True)
         Next
+        For x = 1 To 10
+            If dr("readfromweb" & x) = True Then frmReadFromWeb.StartWebRead(x)
+        Next
+        If dr("inboxtodir") = True Then frmInboxToDirectory.StartInboxToDirectory()
         dr.Close()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        If StartSchedule Then Call SendScheduled()
         Call RefreshCaption()
     End Sub
 
@@ -796,6 +810,69 @@ Partial Public Class MDIParent
         mnustopforward.Enabled = True
         stopforwardtool.Enabled = True
         GForward = True
+        AutoReply.StartWorkers()
+    End Sub
+
+    Private Sub mnustartauto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnustartauto.Click, startautotool.Click
+        StatusStrip.Items(2).Text = "AutoReply Started....."
+        mnustartauto.Enabled = False
+        startautotool.Enabled = False
+        mnustopauto.Enabled = True
+        stopautotool.Enabled = True
+        StartAutoReply = True
+        AutoReply.StartWorkers()
+    End Sub
+
+    ''' <summary>The workers stop too, unless the forwarder still needs them.</summary>
+    Private Sub mnustopauto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnustopauto.Click, stopautotool.Click
+        StatusStrip.Items(2).Text = "AutoReply Stopped....."
+        mnustartauto.Enabled = True
+        startautotool.Enabled = True
+        mnustopauto.Enabled = False
+        stopautotool.Enabled = False
+        StartAutoReply = False
+        If Not GForward Then
+            autoreplyflag = True
+            For x = 1 To 10
+                objAutoreply(x) = Nothing
+            Next
+        End If
+    End Sub
+
+    Private Sub mnustartsch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnustartsch.Click, startschtool.Click
+        StatusStrip.Items(1).Text = "Schedule Started....."
+        mnustartsch.Enabled = False
+        startschtool.Enabled = False
+        mnustopsch.Enabled = True
+        stopschtool.Enabled = True
+        StartSchedule = True
+        Call SendScheduled()
+    End Sub
+
+    Private Sub mnustopsch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnustopsch.Click, stopschtool.Click
+        StatusStrip.Items(1).Text = "Schedule Stopped....."
+        mnustartsch.Enabled = True
+        startschtool.Enabled = True
+        mnustopsch.Enabled = False
+        stopschtool.Enabled = False
+        StartSchedule = False
+    End Sub
+
+    ''' <summary>Every UnProcessed schedule whose date and time have come goes to the outbox and is marked Processed.</summary>
+    Sub SendScheduled()
+        Dim due As New List(Of Object())
+        com = New OleDb.OleDbCommand("select * from schedulesms where status='UnProcessed'", con)
+        dr = com.ExecuteReader
+        While dr.Read
+            If CDate(dr("scheduledate")).Date.Add(CDate(dr("scheduletime")).TimeOfDay) <= Now Then due.Add(New Object() {dr("autono"), dr("mobileno"), dr("message"), dr("Channel"), dr("Priority")})
+        End While
+        dr.Close()
+        For Each row As Object() In due
+            QueueOutbox(row(1), row(2), row(3), row(4))
+            com = New OleDb.OleDbCommand("update schedulesms set status='Processed' where autono=?", con)
+            com.Parameters.AddWithValue("@autono", row(0))
+            com.ExecuteNonQuery()
+        Next
     End Sub
 #End Region
 

@@ -12,7 +12,7 @@ Public Class frmFileFormats
 
         ''''''''''''''Set FilePth
         Me.fpath = Replace(Application.StartupPath, "\bin\debug", "")
-        Me.fpath = Me.fpath + "\Data\Sample Formats\"
+        Me.fpath = Me.fpath + "/Data/Sample Formats/"
         ' fpath must be set first, because checking rd1 raises rd1_CheckedChanged, which loads the
         ' images.
         Me.rd1.Checked = True

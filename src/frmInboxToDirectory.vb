@@ -59,7 +59,7 @@ Partial Public Class frmInboxToDirectory
     ''' resized is maximized again whenever it regains focus, for example after a modal dialog
     ''' closes.
     ''' </summary>
-    Private Sub frmInboxToDirectory_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmInboxToDirectory_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.WindowState = FormWindowState.Maximized
     End Sub
 
