@@ -12,9 +12,12 @@ if [ -n "$need" ]; then
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null
 fi
 dotnet build tests/LanroRen.Tests/LanroRen.Tests.vbproj -nologo -v q
+dotnet build stubs/modem/modem.vbproj -nologo -v q
+dotnet build stubs/webgateway/webgateway.vbproj -nologo -v q
+mkdir -p stubs/run && gcc -shared -fPIC -O2 -o stubs/run/libptyshim.so stubs/ptyshim.c -ldl
 runner="$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 cd tests/LanroRen.Tests/bin/Debug/net48
-export MONO_IOMAP=all
+export MONO_IOMAP=all LD_PRELOAD="$PWD/../../../../../stubs/run/libptyshim.so"
 set +e
 xvfb-run -a mono "$runner" LanroRen.Tests.dll -parallel none | tee /tmp/lanroren-tests.log
 rc=${PIPESTATUS[0]}

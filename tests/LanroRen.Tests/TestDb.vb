@@ -36,6 +36,34 @@ Module TestDb
         f.GetType().GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
     End Sub
 
+    ''' <summary>A mouse click on a control (PerformClick is only for buttons).</summary>
+    Sub ClickOn(ByVal c As Control)
+        c.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    Public Said As New List(Of String)
+    Private answering As Windows.Forms.Timer
+    Private answerWith As DialogResult
+
+    ''' <summary>From now on every message box is answered with this button; what they say goes to Said.</summary>
+    Sub Answer(ByVal result As DialogResult)
+        If answering IsNot Nothing Then answering.Dispose()
+        Said.Clear()
+        answerWith = result
+        answering = New Windows.Forms.Timer With {.Interval = 20}
+        AddHandler answering.Tick, AddressOf CloseBoxes
+        answering.Start()
+    End Sub
+
+    Private Sub CloseBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Said.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                f.DialogResult = answerWith
+            End If
+        Next
+    End Sub
+
     ''' <summary>Lets the window's events run.</summary>
     Sub Pump()
         For i As Integer = 1 To 5
