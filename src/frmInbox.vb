@@ -31,7 +31,7 @@ Public Class frmInbox
 
         ShowGridView()
         If (count > 0) Then
-            If count >= SentCount Then
+            If count >= InCount Then
                 lblrec.Text = "1 To & " & (pgnum * InCount)
             Else
                 lblrec.Text = "1 To & " & count

@@ -55,7 +55,26 @@ Module TestDb
         answering.Start()
     End Sub
 
+    Private fileDialog As FileDialog
+    Private fileAnswer As String
+
+    ''' <summary>The next time this file dialog opens, the file name is typed into it and it is accepted.</summary>
+    Sub AnswerFile(ByVal dialog As FileDialog, ByVal file As String)
+        fileDialog = dialog
+        fileAnswer = file
+    End Sub
+
+    Private Function Field(ByVal o As Object, ByVal name As String) As Object
+        Return GetType(FileDialog).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(o)
+    End Function
+
     Private Sub CloseBoxes(ByVal sender As Object, ByVal e As EventArgs)
+        Dim d As FileDialog = fileDialog
+        If d IsNot Nothing AndAlso CType(Field(d, "fileNameComboBox"), Control).Visible Then
+            fileDialog = Nothing
+            CType(Field(d, "fileNameComboBox"), Control).Text = fileAnswer
+            CType(Field(d, "openSaveButton"), Button).PerformClick()
+        End If
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Said.Add(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))

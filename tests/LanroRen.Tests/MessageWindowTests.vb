@@ -1,0 +1,96 @@
+Public Class MessageWindowTests
+    Sub New()
+        NewDatabase()
+        Answer(DialogResult.OK)
+    End Sub
+
+    Private Sub AddReceived(ByVal mobile As String, ByVal message As String, ByVal at As Date)
+        Exec("insert into received(MobileNo, PersonName, Message, CreatedDtTime, Channel, [Read], SentTime) values(?,'',?,?,'Channel1',False,'')", mobile, message, at)
+    End Sub
+
+    <Fact>
+    Sub ComposeQueuesOneRowPerNumber()
+        Dim f As New frmCompose
+        f.Show()
+        f.txtmobileno.Text = "9876500001, 9876500002"
+        f.txtsms1.Text = "Meeting at 5"
+        f.cmbchannel.Text = "Channel1"
+        f.cmdsend.PerformClick()
+        Assert.Equal(CLng(2), Scalar("select count(*) from outbox where channel='Channel1' and status='Pending' and message='Meeting at 5'"))
+        Assert.Equal("2 Message(s) Queued.", ObjMDI.StatusStrip.Items(0).Text)
+        Assert.Equal("Outbox (2)", ObjMDI.cmdoutbox.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub ComposeRefusesAnEmptyMessageOrNumber()
+        Dim f As New frmCompose
+        f.Show()
+        f.txtmobileno.Text = "9876500001"
+        f.cmdsend.PerformClick()
+        f.txtmobileno.Text = " , "
+        f.txtsms1.Text = "x"
+        f.cmdsend.PerformClick()
+        Assert.Equal({"Please Enter Message.", "Please Enter Mobile No."}, Said.ToArray())
+        Assert.Equal(CLng(0), Scalar("select count(*) from outbox"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub InboxSearchByMobileAndReplyAndForwardFillCompose()
+        AddReceived("9876500001", "first", Now)
+        AddReceived("9876500002", "second", Now)
+        Dim f As New frmInbox
+        Open(f)
+        f.serachtool.PerformClick()
+        f.txtmobile.Text = "500002"
+        f.cmdsearch.PerformClick()
+        Assert.Equal(1, f.dgvInbox.Rows.Count)
+        f.dgvInbox.Item(0, 0).Value = True
+        f.replytool.PerformClick()
+        Assert.Equal("9876500002", ObjCompose.txtmobileno.Text)
+        f.forwardtool.PerformClick()
+        Assert.Equal("second", ObjCompose.txtsms1.Text)
+        Assert.Equal("", ObjCompose.txtmobileno.Text)
+        ObjCompose.Close()
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub InboxExportsTheListedRowsToCsv()
+        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".csv")
+        AddReceived("9876500001", "first", Now)
+        Dim f As New frmInbox
+        Open(f)
+        AnswerFile(f.SaveFileDialog1, file)
+        f.exporttool.PerformClick()
+        Assert.Equal(2, IO.File.ReadAllLines(file).Length)
+        Assert.StartsWith("9876500001,,first,", IO.File.ReadAllLines(file)(1))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub FailureResendMovesTheRowBackToTheOutbox()
+        Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('9876500001','again',?,'Channel1','Channel1')", Now)
+        Dim f As New frmFailure
+        Open(f)
+        f.dgvFailure.Item(0, 0).Value = True
+        f.resendtool.PerformClick()
+        Assert.Equal(CLng(0), Scalar("select count(*) from notsend"))
+        Assert.Equal("again", Scalar("select message from outbox where mobileno='9876500001' and status='Pending' and priority=50"))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub SentListsNewestFirstAndDeletesCheckedRows()
+        Exec("insert into sent(MobileNo, Message, CreatedDtTime, Channel, SentDtTime) values('1','old',?,'Channel1',?)", Now, Now)
+        Exec("insert into sent(MobileNo, Message, CreatedDtTime, Channel, SentDtTime) values('2','new',?,'Channel1',?)", Now, Now)
+        Dim f As New frmSent
+        Open(f)
+        Assert.Equal("new", f.lsvrows.Items(0).SubItems(2).Text)
+        f.lsvrows.Items(0).Checked = True
+        f.cmddelete.PerformClick()
+        Assert.Equal("old", Scalar("select message from sent"))
+        f.Close()
+    End Sub
+End Class

@@ -1,0 +1,77 @@
+Public Class SettingsTests
+    Inherits StandIns
+
+    Sub New()
+        NewDatabase()
+        Answer(DialogResult.OK)
+    End Sub
+
+    <Fact>
+    Sub SettingsAreSavedAndLoadedAndAPageSizeMustBePositive()
+        Dim f As New frmSettings1
+        f.Show()
+        f.txtincount.Text = "abc"
+        f.cmdsave.PerformClick()
+        Assert.Equal("Please Enter a Number above 0.", Said(0))
+        f.txtincount.Text = "5"
+        f.cmbformat.Text = "International"
+        f.cmdsave.PerformClick()
+        InCount = 0
+        MobileFormat = ""
+        LoadSettings()
+        Assert.Equal(5, InCount)
+        Assert.Equal("International", MobileFormat)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Sub InternationalFormIsNinetyOneAndTheLastTenDigits()
+        Assert.Equal("919876500001", Add91("09876500001"))
+        Assert.Equal("919876500001", Add91("+919876500001"))
+    End Sub
+
+    <Fact>
+    Sub SendingThroughTheInternetReachesTheGateway()
+        Dim folder As String = WebGateway()
+        ThruInternet = True
+        MobileFormat = "International"
+        GatewayURL = "http://sms-gateway.example:8080/smsconnect.aspx?user=abcd&&password=1234&&text=<message>&&PhoneNumber=<mobileno>"
+        Dim f As New frmCompose
+        f.Show()
+        f.txtmobileno.Text = "9876500001"
+        f.txtsms1.Text = "Hi & bye"
+        f.cmdsend.PerformClick()
+        Assert.Equal({"919876500001" & vbTab & "Hi & bye"}, File.ReadAllLines(Path.Combine(folder, "sent.txt")))
+        Assert.Equal(CLng(0), Scalar("select count(*) from outbox"))
+        f.Close()
+        GatewayURL = "http://sms-gateway.example:8080/nothing.aspx"
+        Assert.ThrowsAny(Of Exception)(Sub() MakeWebRequest("9876500001", "x"))
+    End Sub
+
+    <Fact>
+    Sub WebLoginAndStartReadBringTheAccountsMessagesIntoTheOutbox()
+        Dim folder As String = WebGateway()
+        File.WriteAllText(Path.Combine(folder, "accounts.txt"), "demo,secret,111" & vbLf)
+        Directory.CreateDirectory(Path.Combine(folder, "spool", "demo"))
+        File.WriteAllText(Path.Combine(folder, "spool", "demo", "1.txt"), "9876500001,9876500002" & vbLf & "Hello web")
+        File.WriteAllText(Path.Combine(folder, "spool", "demo", "2.txt"), "9876500003" & vbLf & "Second")
+        Exec("insert into portsetting values('Channel1','111','/dev/ttyUSB8',9600,8,1,0)")
+        Dim f As New frmReadFromWeb
+        Open(f)
+        f.chk1.Checked = True
+        f.txtuser1.Text = "demo" : f.txtpass1.Text = "wrong"
+        f.txtfetch1.Text = "5" : f.txtmaxqsize1.Text = "100" : f.txtwebdelay1.Text = "500" : f.txtqdelay1.Text = "500"
+        f.cmbchannel1.Text = "Channel2" : f.cmbpriority1.Text = "60"
+        f.cmdlogin1.PerformClick()
+        Assert.Equal("UnSuccessful", f.txtstatus1.Text)
+        f.txtpass1.Text = "secret"
+        f.cmdlogin1.PerformClick()
+        Assert.Equal("Successful", f.txtstatus1.Text)
+        f.cmdstartread.PerformClick()
+        Assert.True(WaitFor(Function() CLng(Scalar("select count(*) from outbox where channel='Channel2' and priority=60")) = 3))
+        Assert.True(CBool(Scalar("select readfromweb1 from autostart")))
+        f.cmdstopread.PerformClick()
+        Assert.True(WebReadFlag)
+        f.Close()
+    End Sub
+End Class
