@@ -13,13 +13,14 @@ Public Class AutoReply
 
     Sub New(ByVal n As Integer)
         Channel = "Channel" & n
+        tcon1.Open()
     End Sub
 
     ''' <summary>Starts the workers of channels 1-10 unless they run already.</summary>
     Shared Sub StartWorkers()
         Dim t As Thread
         Dim w As AutoReply
-        If objAutoreply(1) IsNot Nothing Then Exit Sub
+        If objAutoreply(1) IsNot Nothing And Not autoreplyflag Then Exit Sub
         autoreplyflag = False
         For x As Integer = 1 To 10
             w = New AutoReply(x)
@@ -35,7 +36,6 @@ Public Class AutoReply
         Dim c As OleDbCommand
         Dim r As OleDbDataReader
         Dim found As New List(Of String())
-        tcon1.Open()
         lastNo = Val(New OleDbCommand("select max(autono) from received", tcon1).ExecuteScalar().ToString())
         While Not autoreplyflag AndAlso objAutoreply(Val(Mid(Channel, 8))) Is Me
             Try

@@ -8,7 +8,7 @@ Imports System.Data.OleDb
 Public Class TableWindow
     Inherits System.Windows.Forms.Form
     Private ReadOnly Table As String
-    Private ReadOnly Columns() As String
+    Private ReadOnly Columns(), Captions() As String
     Private ReadOnly Key As Integer
     Private context As String = ""
     Private old() As String
@@ -24,10 +24,11 @@ Public Class TableWindow
         Me.Table = table
         Me.Key = key
         Me.ClientSize = New Size(640, 420)
-        ReDim Columns(fields.Length - 1)
+        ReDim Columns(fields.Length - 1), Captions(fields.Length - 1)
         For i As Integer = 0 To fields.Length - 1
             Dim part() As String = fields(i).Split("|"c)
             Columns(i) = part(0)
+            Captions(i) = part(1)
             lbl = New Label With {.Text = part(1) & " :"}
             lbl.SetBounds(12, y + 3, 100, 20)
             Dim input As New ComboBox With {.Tag = If(part.Length > 2, part(2), Nothing), .Enabled = False}
@@ -130,7 +131,7 @@ Public Class TableWindow
             values(i) = Trim(Inputs(i).Text)
         Next
         If values(Key) = "" Then
-            MsgBox("Please Enter " & Columns(Key) & ".", MsgBoxStyle.Information, "Cann't Empty")
+            MsgBox("Please Enter " & Captions(Key) & ".", MsgBoxStyle.Information, "Cann't Empty")
             Exit Sub
         End If
         c = New OleDbCommand("select count(*) from " & Table & " where " & Columns(Key) & "=?", con)
