@@ -40,21 +40,7 @@ Public Class RowsWindow
     End Sub
 
     Sub FillList()
-        Dim li As ListViewItem
-        lsvrows.Clear()
-        com = New OleDbCommand("select top " & Count & " " & Columns & " from " & Table & " order by autono DESC", con)
-        dr = com.ExecuteReader
-        For i As Integer = 0 To dr.FieldCount - 1
-            lsvrows.Columns.Add(dr.GetName(i), If(i = 2, 260, 130))
-        Next
-        While dr.Read
-            li = New ListViewItem(dr(0).ToString())
-            For i As Integer = 1 To dr.FieldCount - 1
-                li.SubItems.Add(dr(i).ToString())
-            Next
-            lsvrows.Items.Add(li)
-        End While
-        dr.Close()
+        TableWindow.ShowRows(lsvrows, "select top " & Count & " " & Columns & " from " & Table & " order by autono DESC")
     End Sub
 
     Private Sub cmddelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmddelete.Click

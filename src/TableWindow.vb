@@ -56,19 +56,24 @@ Public Class TableWindow
     End Sub
 
     Private Sub FillList()
+        ShowRows(lsvrows, "select " & Join(Columns, ",") & " from " & Table & " order by " & Columns(0))
+    End Sub
+
+    ''' <summary>Lists the rows of a query in a ListView, headed by its field names.</summary>
+    Shared Sub ShowRows(ByVal lsv As ListView, ByVal sql As String)
         Dim li As ListViewItem
-        lsvrows.Clear()
-        com = New OleDbCommand("select " & Join(Columns, ",") & " from " & Table & " order by " & Columns(0), con)
+        lsv.Clear()
+        com = New OleDbCommand(sql, con)
         dr = com.ExecuteReader
         For i As Integer = 0 To dr.FieldCount - 1
-            lsvrows.Columns.Add(dr.GetName(i), 200)
+            lsv.Columns.Add(dr.GetName(i), 160)
         Next
         While dr.Read
             li = New ListViewItem(dr(0).ToString())
             For i As Integer = 1 To dr.FieldCount - 1
                 li.SubItems.Add(dr(i).ToString())
             Next
-            lsvrows.Items.Add(li)
+            lsv.Items.Add(li)
         End While
         dr.Close()
     End Sub
