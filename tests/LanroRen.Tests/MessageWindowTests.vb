@@ -82,6 +82,36 @@ Public Class MessageWindowTests
     End Sub
 
     <Fact>
+    Sub StartResendMovesEveryFailureBackOnTheTimer()
+        Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('9876500001','again',?,'Channel1','Channel1')", Now)
+        ObjMDI.Show()
+        ObjMDI.StartResend.PerformClick()
+        Assert.True(StandIns.WaitFor(Function() CLng(Scalar("select count(*) from notsend")) = 0))
+        Assert.Equal("again", Scalar("select message from outbox where mobileno='9876500001'"))
+        ObjMDI.StopResend.PerformClick()
+        Assert.False(LanroRen.My.MyProject.Forms.frmFailure.Timer1.Enabled)
+    End Sub
+
+    <Fact>
+    Sub ImeiCountShowsTheSuccessesAndKeepsEditsWithinTheDailyLimit()
+        DailyCount = 10
+        Exec("insert into portsuccount values(?,'356938035643801',4)", Today)
+        Dim f As New frmIMEIDetail
+        Open(f)
+        Assert.Equal("356938035643801", f.lsvimei.Items(0).SubItems(2).Text)
+        Assert.Equal("4", f.lsvimei.Items(0).SubItems(3).Text)
+        f.lsvimei.Items(0).Checked = True
+        f.EditMenuItem.PerformClick()
+        f.txtSMSSent.Text = "11"
+        f.btnSave.PerformClick()
+        Assert.Equal("You can not set sent counter more than defined sms send counter in settings", Said(0))
+        f.txtSMSSent.Text = "7"
+        f.btnSave.PerformClick()
+        Assert.Equal(7, CInt(Scalar("select succount from portsuccount")))
+        f.Close()
+    End Sub
+
+    <Fact>
     Sub SentListsNewestFirstAndDeletesCheckedRows()
         Exec("insert into sent(MobileNo, Message, CreatedDtTime, Channel, SentDtTime) values('1','old',?,'Channel1',?)", Now, Now)
         Exec("insert into sent(MobileNo, Message, CreatedDtTime, Channel, SentDtTime) values('2','new',?,'Channel1',?)", Now, Now)
