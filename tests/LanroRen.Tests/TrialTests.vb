@@ -31,6 +31,15 @@ Public Class TrialTests
     End Sub
 
     <Fact>
+    Sub DemoIsDisabledWhenTheClockWentBack()
+        Answer(DialogResult.OK)
+        Dim d As Dialog = StartDialog(New String() {Now.AddDays(-1).ToString("o"), "3", Now.AddDays(2).ToString("o")})
+        Assert.Contains("changed the clock backwards", Said(0))
+        Assert.False(d.cmddemo.Enabled)
+        d.Close()
+    End Sub
+
+    <Fact>
     Sub DemoIsDisabledPastFifteenDays()
         Dim d As Dialog = StartDialog(New String() {Now.AddDays(-16).ToString("o"), "3", Now.ToString("o")})
         Assert.Equal("Used Days 16 of 15.", d.lbluseddays.Text)
