@@ -778,6 +778,10 @@ lp:
 
                     End If
                     MakeWebRequest(mobile, mes)
+                    com = New OleDbCommand("delete from notsend where mobileno=? and autono=?", con)
+                    com.Parameters.AddWithValue("@mobileno", dr1("mobileno"))
+                    com.Parameters.AddWithValue("@autono", no)
+                    com.ExecuteNonQuery()
                 End If
 
             End While
