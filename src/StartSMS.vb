@@ -59,7 +59,27 @@ Module StartSMS
         End If
     End Sub
 
-    ''' <summary>What the workers of lines first..last know, and their total speed.</summary>
+    ''' <summary>A window of lines first..first+9 as it opens: buttons as the lines run, and what they know.</summary>
+    Sub LoadLines(ByVal f As Form, ByVal first As Integer)
+        Dim any As Boolean = False
+        For n As Integer = first To first + 9
+            ShowButtons(f, n)
+            any = any Or Running(n)
+        Next
+        f.Controls.Find("cmdstopall", True)(0).Enabled = any
+        ShowLines(f, first)
+    End Sub
+
+    ''' <summary>Start All: every stopped line of the window that has a device starts.</summary>
+    Sub StartAll(ByVal f As Form, ByVal first As Integer)
+        For n As Integer = first To first + 9
+            If Not Running(n) Then StartButton(f, n, True)
+        Next
+        f.Controls.Find("cmdstartall", True)(0).Enabled = False
+        f.Controls.Find("cmdstopall", True)(0).Enabled = True
+    End Sub
+
+    ''' <summary>What the workers of lines first..first+9 know, and their total speed.</summary>
     Sub ShowLines(ByVal f As Form, ByVal first As Integer)
         Dim total As Double = 0
         For n As Integer = first To first + 9

@@ -1,15 +1,20 @@
 Partial Public Class frmStartSMS
 
+    'Form overrides dispose to clean up the component list (its Timer1 among them).
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
     Private Sub frmStartSMS_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.WindowState = FormWindowState.Maximized
     End Sub
 
     Private Sub frmStartSMS_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        For n As Integer = 1 To 10
-            ShowButtons(Me, n)
-        Next
-        cmdstopall.Enabled = Running(1) Or Running(2) Or Running(3) Or Running(4) Or Running(5) Or Running(6) Or Running(7) Or Running(8) Or Running(9) Or Running(10)
-        ShowLines(Me, 1)
+        LoadLines(Me, 1)
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -26,11 +31,7 @@ Partial Public Class frmStartSMS
     End Sub
 
     Private Sub cmdstartall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdstartall.Click
-        For n As Integer = 1 To 10
-            If Not Running(n) Then StartButton(Me, n, True)
-        Next
-        cmdstartall.Enabled = False
-        cmdstopall.Enabled = True
+        StartAll(Me, 1)
     End Sub
 
     ''' <summary>As Stop All of SMS Detail2: running lines stop, autostart is left as it was.</summary>

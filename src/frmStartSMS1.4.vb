@@ -5,11 +5,7 @@ Partial Public Class frmStartSMS1
     End Sub
 
     Private Sub frmStartSMS1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        For n As Integer = 11 To 20
-            ShowButtons(Me, n)
-        Next
-        cmdstopall.Enabled = Running(11) Or Running(12) Or Running(13) Or Running(14) Or Running(15) Or Running(16) Or Running(17) Or Running(18) Or Running(19) Or Running(20)
-        ShowLines(Me, 11)
+        LoadLines(Me, 11)
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -26,10 +22,6 @@ Partial Public Class frmStartSMS1
     End Sub
 
     Private Sub cmdstartall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdstartall.Click
-        For n As Integer = 11 To 20
-            If Not Running(n) Then StartButton(Me, n, True)
-        Next
-        cmdstartall.Enabled = False
-        cmdstopall.Enabled = True
+        StartAll(Me, 11)
     End Sub
 End Class

@@ -68,6 +68,25 @@ Public Class ModemTests
     End Sub
 
     <Fact>
+    Sub TheSmsDetailWindowStartsAndStopsItsLines()
+        Modem("/dev/ttyUSB8", "356938035643804")
+        Exec("insert into portsetting values('Channel1','356938035643804','/dev/ttyUSB8',9600,8,1,0)")
+        Dim f As New frmStartSMS
+        Open(f)
+        f.cmdstartall.PerformClick()
+        Assert.True(Running(1))
+        Assert.False(Running(2))
+        Assert.True(f.cmdstop1.Enabled)
+        Assert.True(CBool(Scalar("select StartSMS1 from autostart")))
+        Assert.True(WaitFor(Function() StartSMS.Lines(1).Detail = "IMEI 356938035643804"))
+        f.cmdstop1.PerformClick()
+        Assert.False(Running(1))
+        Assert.True(f.cmdstart1.Enabled)
+        Assert.False(CBool(Scalar("select StartSMS1 from autostart")))
+        f.Close()
+    End Sub
+
+    <Fact>
     Sub StartWithoutADeviceSaysSo()
         Assert.False(StartLine(3))
         Assert.Equal("No Device Connected at Channel3", Said(0))
