@@ -18,7 +18,7 @@ Namespace Global.System.Data.OleDb
         Implements IDisposable
         Friend Inner As SqliteConnection
         Friend Pending As OleDbTransaction
-        Private ReadOnly DateColumns As New Dictionary(Of String, List(Of String))(StringComparer.OrdinalIgnoreCase)
+        Private ReadOnly TableColumns As New Dictionary(Of String, List(Of String))(StringComparer.OrdinalIgnoreCase)
 
         Public Sub New(ByVal connectionString As String)
             Dim m As Match = Regex.Match(connectionString, "Data Source=([^;]+)", RegexOptions.IgnoreCase)
@@ -51,10 +51,10 @@ Namespace Global.System.Data.OleDb
             Return Pending
         End Function
 
-        ''' <summary>The names of a table's Date/Time columns, in column order (all columns listed, Nothing for the others).</summary>
+        ''' <summary>A table's columns in order, each as "name|TYPE".</summary>
         Friend Function ColumnTypes(ByVal table As String) As List(Of String)
-            SyncLock DateColumns
-                If Not DateColumns.ContainsKey(table) Then
+            SyncLock TableColumns
+                If Not TableColumns.ContainsKey(table) Then
                     Dim cols As New List(Of String)
                     Using c As New SqliteCommand("pragma table_info(" & table & ")", Inner)
                         Using r As SqliteDataReader = c.ExecuteReader()
@@ -63,9 +63,9 @@ Namespace Global.System.Data.OleDb
                             End While
                         End Using
                     End Using
-                    DateColumns(table) = cols
+                    TableColumns(table) = cols
                 End If
-                Return DateColumns(table)
+                Return TableColumns(table)
             End SyncLock
         End Function
     End Class
@@ -176,15 +176,12 @@ Namespace Global.System.Data.OleDb
 
         Public ReadOnly Property FieldCount() As Integer
             Get
-                Return Names.Count
+                Return Inner.FieldCount
             End Get
         End Property
 
         Public Function GetName(ByVal i As Integer) As String
-            For Each kv As KeyValuePair(Of String, Integer) In Names
-                If kv.Value = i Then Return kv.Key
-            Next
-            Return ""
+            Return Inner.GetName(i)
         End Function
 
         Default Public ReadOnly Property Item(ByVal name As String) As Object
