@@ -668,6 +668,8 @@ Public Class frmFailure
         ' on the dirty-state change makes the header box follow each click at once, instead of
         ' waiting until the cell loses focus.
         AddHandler theDataGridView.CurrentCellDirtyStateChanged, AddressOf DataGridView_CurrentCellDirtyStateChanged
+        ' Mono marks a clicked box dirty only when the cell is left, so the click commits it too.
+        AddHandler theDataGridView.CellContentClick, AddressOf DataGridView_CurrentCellDirtyStateChanged
     End Sub
     Private _IsSelectAllChecked As Boolean
     ' Change all of the CheckBoxes Values to match that of the header

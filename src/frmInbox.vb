@@ -612,6 +612,8 @@ Public Class frmInbox
         ' Handle the DataGridView's CellValueChanged and CurrentCellDirtyStateChanged events
         AddHandler theDataGridView.CellValueChanged, AddressOf DataGridView_CellChecked
         AddHandler theDataGridView.CurrentCellDirtyStateChanged, AddressOf DataGridView_CurrentCellDirtyStateChanged
+        ' Mono marks a clicked box dirty only when the cell is left, so the click commits it too.
+        AddHandler theDataGridView.CellContentClick, AddressOf DataGridView_CurrentCellDirtyStateChanged
     End Sub
     Private Sub HeaderCheckBox_Click(ByVal sender As Object, ByVal e As EventArgs)
         ' This flag stops DataGridView_CellChecked from rechecking the header for every row set by

@@ -568,6 +568,8 @@ Public Class frmOutbox
         AddHandler theDataGridView.CellValueChanged, AddressOf DataGridView_CellChecked
         ' Add the DataGridView CurrentCellDirtyStateChanged Event Handler
         AddHandler theDataGridView.CurrentCellDirtyStateChanged, AddressOf DataGridView_CurrentCellDirtyStateChanged
+        ' Mono marks a clicked box dirty only when the cell is left, so the click commits it too.
+        AddHandler theDataGridView.CellContentClick, AddressOf DataGridView_CurrentCellDirtyStateChanged
     End Sub
 
     ''' <summary>

@@ -82,6 +82,34 @@ Public Class MessageWindowTests
     End Sub
 
     <Fact>
+    Sub BoxesTickedByAClickAreTheRowsTheButtonsActOn()
+        QueueOutbox("9876500001", "out", "Channel1", 50)
+        AddReceived("9876500002", "in", Now)
+        Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('9876500003','a',?,'Channel1','Channel1')", Now)
+        Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('9876500004','b',?,'Channel1','Channel1')", Now)
+        Dim o As New frmOutbox
+        Open(o)
+        ClickCell(o.dgvOutbox, 0, 0)
+        o.replytool.PerformClick()
+        Assert.Equal("9876500001", ObjCompose.txtmobileno.Text)
+        Dim i As New frmInbox
+        Open(i)
+        ClickCell(i.dgvInbox, 0, 0)
+        i.replytool.PerformClick()
+        Assert.Equal("9876500002", ObjCompose.txtmobileno.Text)
+        Answer(DialogResult.Yes)
+        Dim f As New frmFailure
+        Open(f)
+        ClickCell(f.dgvFailure, 0, 0)
+        ClickCell(f.dgvFailure, 0, 1)
+        f.deletetool.PerformClick()
+        Assert.Equal("Really  want to Delete 2 Checked Records?", Said(0))
+        Assert.Equal(CLng(0), Scalar("select count(*) from notsend"))
+        ObjCompose.Close()
+        o.Close() : i.Close() : f.Close()
+    End Sub
+
+    <Fact>
     Sub StartResendMovesEveryFailureBackOnTheTimer()
         Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('9876500001','again',?,'Channel1','Channel1')", Now)
         ObjMDI.Show()
