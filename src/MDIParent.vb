@@ -28,10 +28,10 @@ Partial Public Class MDIParent
         ' is set before Show so the form opens inside this window.
         If Not IsNothing(ObjReplySetting) Then
             If ObjReplySetting.IsDisposed = False Then
-                ' BringToFront moves an already open but hidden or covered instance to the top
+                ' Activate moves an already open but hidden or covered instance to the top
                 ' instead of opening a second copy.
                 ObjReplySetting.Show()
-                ObjReplySetting.BringToFront()
+                ObjReplySetting.Activate()
             Else
                 ObjReplySetting = New frmAutoReplySettings
                 ObjReplySetting.MdiParent = Me
@@ -48,7 +48,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjSubSetting) Then
             If ObjSubSetting.IsDisposed = False Then
                 ObjSubSetting.Show()
-                ObjSubSetting.BringToFront()
+                ObjSubSetting.Activate()
             Else
                 ObjSubSetting = New frmSubScribeSettings
                 ObjSubSetting.MdiParent = Me
@@ -65,7 +65,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjCategory) Then
             If ObjCategory.IsDisposed = False Then
                 ObjCategory.Show()
-                ObjCategory.BringToFront()
+                ObjCategory.Activate()
             Else
                 ObjCategory = New frmSubCategory
                 ObjCategory.MdiParent = Me
@@ -82,7 +82,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjSubCompose) Then
             If ObjSubCompose.IsDisposed = False Then
                 ObjSubCompose.Show()
-                ObjSubCompose.BringToFront()
+                ObjSubCompose.Activate()
             Else
                 ObjSubCompose = New frmSubCompose
                 ObjSubCompose.MdiParent = Me
@@ -99,7 +99,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjSubCatInfo) Then
             If ObjSubCatInfo.IsDisposed = False Then
                 ObjSubCatInfo.Show()
-                ObjSubCatInfo.BringToFront()
+                ObjSubCatInfo.Activate()
             Else
                 ObjSubCatInfo = New frmSubCategoryInfo
                 ObjSubCatInfo.MdiParent = Me
@@ -120,7 +120,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjGateway) Then
             If ObjGateway.IsDisposed = False Then
                 ObjGateway.Show()
-                ObjGateway.BringToFront()
+                ObjGateway.Activate()
             Else
                 ObjGateway = New frmSettings
                 ObjGateway.MdiParent = Me
@@ -162,7 +162,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjWebInbox) Then
             If ObjWebInbox.IsDisposed = False Then
                 ObjWebInbox.Show()
-                ObjWebInbox.BringToFront()
+                ObjWebInbox.Activate()
             Else
                 ObjWebInbox = New frmReadFromWeb
                 ObjWebInbox.MdiParent = Me
@@ -195,7 +195,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjForward) Then
             If ObjForward.IsDisposed = False Then
                 ObjForward.Show()
-                ObjForward.BringToFront()
+                ObjForward.Activate()
             Else
                 ObjForward = New frmForward
                 ObjForward.MdiParent = Me
@@ -213,7 +213,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjKeyForward) Then
             If ObjKeyForward.IsDisposed = False Then
                 ObjKeyForward.Show()
-                ObjKeyForward.BringToFront()
+                ObjKeyForward.Activate()
             Else
                 ObjKeyForward = New frmKeywordForwarder
                 ObjKeyForward.MdiParent = Me
@@ -231,7 +231,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjAllowSetting) Then
             If ObjAllowSetting.IsDisposed = False Then
                 ObjAllowSetting.Show()
-                ObjAllowSetting.BringToFront()
+                ObjAllowSetting.Activate()
             Else
                 ObjAllowSetting = New frmAllowedSetting
                 ObjAllowSetting.MdiParent = Me
@@ -248,7 +248,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjForwardAllowed) Then
             If ObjForwardAllowed.IsDisposed = False Then
                 ObjForwardAllowed.Show()
-                ObjForwardAllowed.BringToFront()
+                ObjForwardAllowed.Activate()
             Else
                 ObjForwardAllowed = New frmForwardAllowed
                 ObjForwardAllowed.MdiParent = Me
@@ -265,7 +265,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjForwardNotAllowed) Then
             If ObjForwardNotAllowed.IsDisposed = False Then
                 ObjForwardNotAllowed.Show()
-                ObjForwardNotAllowed.BringToFront()
+                ObjForwardNotAllowed.Activate()
             Else
                 ObjForwardNotAllowed = New frmForwardNotAllowed
                 ObjForwardNotAllowed.MdiParent = Me
@@ -282,7 +282,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjForwardAllowSetting) Then
             If ObjForwardAllowSetting.IsDisposed = False Then
                 ObjForwardAllowSetting.Show()
-                ObjForwardAllowSetting.BringToFront()
+                ObjForwardAllowSetting.Activate()
             Else
                 ObjForwardAllowSetting = New frmForwardAllowedSetting
                 ObjForwardAllowSetting.MdiParent = Me
@@ -363,7 +363,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjStartSMS) Then
             If ObjStartSMS.IsDisposed = False Then
                 ObjStartSMS.Show()
-                ObjStartSMS.BringToFront()
+                ObjStartSMS.Activate()
             Else
                 ObjStartSMS = New frmStartSMS
                 ObjStartSMS.MdiParent = Me
@@ -379,7 +379,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjDetectDevice) Then
             If ObjDetectDevice.IsDisposed = False Then
                 ObjDetectDevice.Show()
-                ObjDetectDevice.BringToFront()
+                ObjDetectDevice.Activate()
             Else
                 ObjDetectDevice = New frmDetectDevices
                 ObjDetectDevice.MdiParent = Me
@@ -402,7 +402,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjSetting) Then
             If ObjSetting.IsDisposed = False Then
                 ObjSetting.Show()
-                ObjSetting.BringToFront()
+                ObjSetting.Activate()
             Else
                 ObjSetting = New frmSettings1
                 ObjSetting.MdiParent = Me
@@ -419,7 +419,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjDirOutbox) Then
             If ObjDirOutbox.IsDisposed = False Then
                 ObjDirOutbox.Show()
-                ObjDirOutbox.BringToFront()
+                ObjDirOutbox.Activate()
             Else
                 ObjDirOutbox = New frmOutboxDirectory
                 ObjDirOutbox.MdiParent = Me
@@ -436,7 +436,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjInboxTodir) Then
             If ObjInboxTodir.IsDisposed = False Then
                 ObjInboxTodir.Show()
-                ObjInboxTodir.BringToFront()
+                ObjInboxTodir.Activate()
             Else
                 ObjInboxTodir = New frmInboxToDirectory
                 ObjInboxTodir.MdiParent = Me
@@ -453,7 +453,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjDeleteFromSIm) Then
             If ObjDeleteFromSIm.IsDisposed = False Then
                 ObjDeleteFromSIm.Show()
-                ObjDeleteFromSIm.BringToFront()
+                ObjDeleteFromSIm.Activate()
             Else
                 ObjDeleteFromSIm = New frmDeleteFromSIM
                 ObjDeleteFromSIm.MdiParent = Me
@@ -520,7 +520,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjIMEICount) Then
             If ObjIMEICount.IsDisposed = False Then
                 ObjIMEICount.Show()
-                ObjIMEICount.BringToFront()
+                ObjIMEICount.Activate()
             Else
                 ObjIMEICount = New frmIMEIDetail
                 ObjIMEICount.MdiParent = Me
@@ -537,7 +537,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjInitialize) Then
             If ObjInitialize.IsDisposed = False Then
                 ObjInitialize.Show()
-                ObjInitialize.BringToFront()
+                ObjInitialize.Activate()
             Else
                 ObjInitialize = New frmInitModem
                 ObjInitialize.MdiParent = Me
@@ -555,7 +555,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjHttpSettings) Then
             If ObjHttpSettings.IsDisposed = False Then
                 ObjHttpSettings.Show()
-                ObjHttpSettings.BringToFront()
+                ObjHttpSettings.Activate()
             Else
                 ObjHttpSettings = New frmHttpSettings
                 ObjHttpSettings.MdiParent = Me
@@ -572,7 +572,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjUserMgt) Then
             If ObjUserMgt.IsDisposed = False Then
                 ObjUserMgt.Show()
-                ObjUserMgt.BringToFront()
+                ObjUserMgt.Activate()
             Else
                 ObjUserMgt = New frmUserManagement
                 ObjUserMgt.MdiParent = Me
@@ -589,7 +589,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjStudKeyword) Then
             If ObjStudKeyword.IsDisposed = False Then
                 ObjStudKeyword.Show()
-                ObjStudKeyword.BringToFront()
+                ObjStudKeyword.Activate()
             Else
                 ObjStudKeyword = New frmStudentKeyword
                 ObjStudKeyword.MdiParent = Me
@@ -610,7 +610,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjCheckBalance) Then
             If ObjCheckBalance.IsDisposed = False Then
                 ObjCheckBalance.Show()
-                ObjCheckBalance.BringToFront()
+                ObjCheckBalance.Activate()
             Else
                 ObjCheckBalance = New frmCheckBalance
                 ObjCheckBalance.MdiParent = Me
@@ -627,7 +627,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjCheckBalance) Then
             If ObjCheckBalance.IsDisposed = False Then
                 ObjCheckBalance.Show()
-                ObjCheckBalance.BringToFront()
+                ObjCheckBalance.Activate()
             Else
                 ObjCheckBalance = New frmCheckBalance
                 ObjCheckBalance.MdiParent = Me
@@ -644,7 +644,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjSimMap) Then
             If ObjSimMap.IsDisposed = False Then
                 ObjSimMap.Show()
-                ObjSimMap.BringToFront()
+                ObjSimMap.Activate()
             Else
                 ObjSimMap = New frmSimCardMap
                 ObjSimMap.MdiParent = Me
@@ -665,7 +665,7 @@ Partial Public Class MDIParent
         If Not IsNothing(ObjStartSMS1) Then
             If ObjStartSMS1.IsDisposed = False Then
                 ObjStartSMS1.Show()
-                ObjStartSMS1.BringToFront()
+                ObjStartSMS1.Activate()
             Else
                 ObjStartSMS1 = New frmStartSMS1
                 ObjStartSMS1.MdiParent = Me
@@ -732,7 +732,7 @@ Partial Public Class MDIParent
 
     ''' <summary>
     ''' The single-instance pattern of the handlers above: a closed (disposed) window is built
-    ''' again, an open one is brought to the front.
+    ''' again, an open one is activated (brought to the front, in the state of the others).
     ''' </summary>
     Private Sub ShowChild(Of T As {Form, New})(ByRef holder As T)
         If IsNothing(holder) OrElse holder.IsDisposed Then
@@ -740,7 +740,7 @@ Partial Public Class MDIParent
             holder.MdiParent = Me
         End If
         holder.Show()
-        holder.BringToFront()
+        holder.Activate()
     End Sub
 
     Private Sub cmdinbox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdinbox.Click, inboxtool.Click
@@ -759,7 +759,7 @@ Partial Public Class MDIParent
     Private Sub cmdfailure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdfailure.Click, failuretool.Click
         frmFailure.MdiParent = Me
         frmFailure.Show()
-        frmFailure.BringToFront()
+        frmFailure.Activate()
     End Sub
 
     Private Sub cmdcompose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcompose.Click, mnucompose.Click

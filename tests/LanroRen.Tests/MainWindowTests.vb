@@ -36,6 +36,22 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Sub AnOpenWindowComesBackWholeWhenAskedForAgain()
+        ObjMDI.Show()
+        For Each item As Object In New Object() {ObjMDI.cmdinbox, ObjMDI.mnugateway, ObjMDI.cmdfailure}
+            item.PerformClick()
+            Dim shown As Form = ObjMDI.ActiveMdiChild
+            ObjMDI.cmdcompose.PerformClick()
+            item.PerformClick()
+            Assert.Same(shown, ObjMDI.ActiveMdiChild)
+            Assert.Equal(FormWindowState.Maximized, shown.WindowState)
+        Next
+        For Each f As Form In ObjMDI.MdiChildren
+            f.Close()
+        Next
+    End Sub
+
+    <Fact>
     Sub DeleteInboxAsksAndClears()
         Exec("insert into received(MobileNo, Message, CreatedDtTime, Channel, [Read]) values('1','a',?,'Channel1',False)", Now)
         ObjMDI.mnudelinbox.PerformClick()
