@@ -269,7 +269,7 @@ Public Class frmFailure
 
                     End If
                     com = New OleDbCommand("delete from notsend where mobileno=? and autono=?", con)
-                    com.Parameters.AddWithValue("@mobileno", mobile)
+                    com.Parameters.AddWithValue("@mobileno", dgvFailure(2, m).Value)
                     com.Parameters.AddWithValue("@autono", no)
                     com.ExecuteNonQuery()
 
@@ -641,7 +641,7 @@ Public Class frmFailure
 
             End If
             com = New OleDbCommand("delete from notsend where mobileno=? and autono=?", con)
-            com.Parameters.AddWithValue("@mobileno", mobile)
+            com.Parameters.AddWithValue("@mobileno", dr1("mobileno"))
             com.Parameters.AddWithValue("@autono", no)
             com.ExecuteNonQuery()
         End While

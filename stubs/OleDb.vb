@@ -152,36 +152,46 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
+    ''' <summary>
+    ''' The rows are read at once and the statement let go, so the reader holds no snapshot that
+    ''' would refuse a write on its connection while the program reads on (Jet keeps none).
+    ''' </summary>
     Public Class OleDbDataReader
         Implements IDisposable
-        Private ReadOnly Command As SqliteCommand
-        Private ReadOnly Inner As SqliteDataReader
+        Private ReadOnly Fields As New List(Of String)
+        Private ReadOnly Rows As New List(Of Object())
+        Private Current As Integer = -1
         Private ReadOnly Names As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
 
         Friend Sub New(ByVal c As SqliteCommand)
-            Command = c
-            Inner = c.ExecuteReader()
-            For i As Integer = 0 To Inner.FieldCount - 1
-                If Not Names.ContainsKey(Inner.GetName(i)) Then Names.Add(Inner.GetName(i), i)
-            Next
+            Using c
+                Using r As SqliteDataReader = c.ExecuteReader()
+                    For i As Integer = 0 To r.FieldCount - 1
+                        Fields.Add(r.GetName(i))
+                        If Not Names.ContainsKey(r.GetName(i)) Then Names.Add(r.GetName(i), i)
+                    Next
+                    While r.Read()
+                        Dim values(r.FieldCount - 1) As Object
+                        r.GetValues(values)
+                        Rows.Add(values)
+                    End While
+                End Using
+            End Using
         End Sub
 
-        ''' <summary>A reader that has reached its end lets go of its statement, so it holds no old snapshot.</summary>
         Public Function Read() As Boolean
-            If Inner.IsClosed Then Return False
-            If Inner.Read() Then Return True
-            Close()
-            Return False
+            If Current < Rows.Count Then Current += 1
+            Return Current < Rows.Count
         End Function
 
         Public ReadOnly Property FieldCount() As Integer
             Get
-                Return Inner.FieldCount
+                Return Fields.Count
             End Get
         End Property
 
         Public Function GetName(ByVal i As Integer) As String
-            Return Inner.GetName(i)
+            Return Fields(i)
         End Function
 
         Default Public ReadOnly Property Item(ByVal name As String) As Object
@@ -192,13 +202,12 @@ Namespace Global.System.Data.OleDb
 
         Default Public ReadOnly Property Item(ByVal i As Integer) As Object
             Get
-                Return Inner.GetValue(i)
+                Return Rows(Current)(i)
             End Get
         End Property
 
         Public Sub Close()
-            If Not Inner.IsClosed Then Inner.Close()
-            Command.Dispose()
+            Current = Rows.Count
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose

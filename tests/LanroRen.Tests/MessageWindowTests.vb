@@ -70,14 +70,18 @@ Public Class MessageWindowTests
     End Sub
 
     <Fact>
-    Sub FailureResendMovesTheRowBackToTheOutbox()
-        Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('9876500001','again',?,'Channel1','Channel1')", Now)
+    Sub FailureResendAndResendAllMoveTheRowsBackToTheOutbox()
+        Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('9876500001','first',?,'Channel1','Channel1')", Now.AddMinutes(-1))
+        Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('NOTAPHONE123','again',?,'Channel1','Channel1')", Now)
         Dim f As New frmFailure
         Open(f)
         f.dgvFailure.Item(0, 0).Value = True
         f.resendtool.PerformClick()
+        Assert.Equal("first", Scalar("select message from notsend"))
+        Assert.Equal("again", Scalar("select message from outbox where mobileno='TAPHONE123' and status='Pending' and priority=50"))
+        f.ResendAllTool.PerformClick()
         Assert.Equal(CLng(0), Scalar("select count(*) from notsend"))
-        Assert.Equal("again", Scalar("select message from outbox where mobileno='9876500001' and status='Pending' and priority=50"))
+        Assert.Equal("first", Scalar("select message from outbox where mobileno='9876500001'"))
         f.Close()
     End Sub
 

@@ -49,6 +49,25 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Sub FailuresResentThroughTheInternetLeaveFailure()
+        Dim folder As String = WebGateway()
+        ThruInternet = True
+        MobileFormat = "International"
+        GatewayURL = "http://sms-gateway.example:8080/smsconnect.aspx?text=<message>&&PhoneNumber=<mobileno>"
+        Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('09876500001','one',?,'Any','Channel1')", Now.AddMinutes(-1))
+        Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('+919876500002','two',?,'Any','Channel1')", Now)
+        Dim f As New frmFailure
+        Open(f)
+        f.dgvFailure.Item(0, 0).Value = True
+        f.resendtool.PerformClick()
+        Assert.Equal("one", Scalar("select message from notsend"))
+        f.ResendAllTool.PerformClick()
+        Assert.Equal(CLng(0), Scalar("select count(*) from notsend"))
+        Assert.Equal({"919876500002" & vbTab & "two", "919876500001" & vbTab & "one"}, File.ReadAllLines(Path.Combine(folder, "sent.txt")))
+        f.Close()
+    End Sub
+
+    <Fact>
     Sub WebLoginAndStartReadBringTheAccountsMessagesIntoTheOutbox()
         Dim folder As String = WebGateway()
         File.WriteAllText(Path.Combine(folder, "accounts.txt"), "demo,secret,111" & vbLf)
