@@ -94,7 +94,10 @@ Namespace Global.Microsoft.Office.Interop.Excel
                 Dim row As New Dictionary(Of String, Object)
                 For col As Integer = AscW("A"c) To AscW(lastCol)
                     Dim key As String = ChrW(col) & r
-                    row.Add(ChrW(col), If(Cells.ContainsKey(key), Cells(key).Value, Nothing))
+                    Dim value As Object = If(Cells.ContainsKey(key), Cells(key).Value, Nothing)
+                    ' A time of day is a Date on 30 Dec 1899; Excel keeps it as its fraction of a day.
+                    If TypeOf value Is Date AndAlso CDate(value).Date = Date.FromOADate(0) Then value = TimeSpan.FromDays(CDate(value).ToOADate())
+                    row.Add(ChrW(col), value)
                 Next
                 result.Add(row)
             Next

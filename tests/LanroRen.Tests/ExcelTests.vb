@@ -27,6 +27,27 @@ Public Class ExcelTests
     End Sub
 
     <Fact>
+    Sub ScheduleExportKeepsTimesOfDayAndFailureExportHeadsEachColumn()
+        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
+        Exec("insert into schedulesms(mobileno, message, scheduledate, scheduletime, Channel, Priority, Status, Scheme) values('9876500001','later',?,?,'Any',50,'UnProcessed',0)", Today, Date.MinValue.AddHours(21).AddMinutes(28))
+        Dim s As New frmSchedule
+        Open(s)
+        AnswerFile(s.SaveFileDialog1, file)
+        s.exporttool.PerformClick()
+        Assert.Equal(New TimeSpan(21, 28, 0), Cells(file, "D2"))
+        s.Close()
+        Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('9876500001','again',?,'Any','Channel1')", Now)
+        Dim f As New frmFailure
+        Open(f)
+        file = file.Replace(".xlsx", "-failure.xlsx")
+        AnswerFile(f.SaveFileDialog1, file)
+        f.exporttool.PerformClick()
+        Assert.Equal("ProcessChnl", Cells(file, "E1"))
+        Assert.Equal("Channel1", Cells(file, "E2"))
+        f.Close()
+    End Sub
+
+    <Fact>
     Sub ForwarderRulesAreImportedFromSheet1()
         Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xlsx")
         IO.File.Copy(Path.Combine(AppPath, "Data", "DummyManager.xlsx"), file)
