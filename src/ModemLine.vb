@@ -162,7 +162,7 @@ Public Class ModemLine
             c.ExecuteNonQuery()
         End SyncLock
         InOut = "Out"
-        Mobile = mobile
+        Me.Mobile = mobile
         answer = Command(port, "AT+CMGS=""" & mobile & """" & vbCr)
         If answer.EndsWith("> ") Then answer = Command(port, message & Chr(26), 30000)
         If answer.Contains("+CMGS") Then

@@ -39,6 +39,7 @@ Public Class ModemTests
         Dim folder As String = StartLineOne("356938035643801")
         Assert.True(WaitFor(Function() CLng(Scalar("select count(*) from notsend")) = 1 And Lines(Path.Combine(folder, "sent.txt")).Length = 2))
         Assert.Equal({"9876500001" & vbTab & "one", "9876500002" & vbTab & "two"}, Lines(Path.Combine(folder, "sent.txt")))
+        Assert.Equal("98abc", StartSMS.Lines(1).Mobile)
         Assert.Equal(CLng(2), Scalar("select count(*) from sent where channel='Channel1'"))
         Assert.Equal("Channel1", Scalar("select ProcessChnl from notsend where mobileno='98abc'"))
         Assert.Equal("9876500003", Scalar("select mobileno from outbox"))
