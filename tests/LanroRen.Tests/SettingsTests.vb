@@ -25,6 +25,12 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Sub SettingsKeyIsTheSameForEveryCommitsBuild()
+        Dim version As Reflection.AssemblyInformationalVersionAttribute = GetType(MDIParent).Assembly.GetCustomAttributes(GetType(Reflection.AssemblyInformationalVersionAttribute), False)(0)
+        Assert.DoesNotContain("+", version.InformationalVersion)
+    End Sub
+
+    <Fact>
     Sub InternationalFormIsNinetyOneAndTheLastTenDigits()
         Assert.Equal("919876500001", Add91("09876500001"))
         Assert.Equal("919876500001", Add91("+919876500001"))
