@@ -646,6 +646,7 @@ Public Class frmFailure
             com.ExecuteNonQuery()
         End While
         dr1.Close()
+        ShowGridView()
     End Sub
     Private Sub AddSelectAllCheckBox(ByVal theDataGridView As DataGridView)
         ' Create a CheckBox and add it to the control

@@ -81,6 +81,7 @@ Public Class MessageWindowTests
         Assert.Equal("again", Scalar("select message from outbox where mobileno='TAPHONE123' and status='Pending' and priority=50"))
         f.ResendAllTool.PerformClick()
         Assert.Equal(CLng(0), Scalar("select count(*) from notsend"))
+        Assert.Equal(0, f.dgvFailure.Rows.Count)
         Assert.Equal("first", Scalar("select message from outbox where mobileno='9876500001'"))
         f.Close()
     End Sub
