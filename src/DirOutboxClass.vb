@@ -52,6 +52,7 @@ Public Class DirOutboxClass
             End If
         End If
         tdr2.Close()
+        tcon1.Close()
 
     End Sub
 
@@ -225,6 +226,7 @@ Public Class DirOutboxClass
             End If
 
         End If
+        If l < 10 Then flag = True : Exit Sub
 
         flag = False
         ' Any character outside ASCII 48–57 ("0"–"9") rejects the name.

@@ -27,6 +27,7 @@ Public Class FolderTests
         f.cmdstart.PerformClick()
         File.WriteAllText(Path.Combine(folder, "9876543210.txt"), "From a file")
         File.WriteAllText(Path.Combine(folder, "98765abc.txt"), "Not a number")
+        File.WriteAllText(Path.Combine(folder, "12_34567890.txt"), "Too short a number")
         Assert.True(WaitFor(Function() Directory.GetFiles(folder).Length = 0))
         Assert.Equal("From a file", Scalar("select message from outbox where mobileno='9876543210' and channel='Channel1' and priority=50"))
         Assert.Equal(CLng(1), Scalar("select count(*) from outbox"))
