@@ -63,15 +63,21 @@ Public Class WebRead
                     webreq.ContentLength = postObj.Length
 
                     Dim requestStream As Stream = webreq.GetRequestStream()
-                    requestStream.Write(postObj, 0, postObj.Length)
-                    requestStream.Close()
+                    Try
+                        requestStream.Write(postObj, 0, postObj.Length)
+                    Finally
+                        requestStream.Close()
+                    End Try
 
                     response = webreq.GetResponse
-                    st = response.GetResponseStream
-                    sr = New StreamReader(st)
-                    mainanswer = sr.ReadToEnd
-                    sr.Close()
-                    response.Close()
+                    Try
+                        st = response.GetResponseStream
+                        sr = New StreamReader(st)
+                        mainanswer = sr.ReadToEnd
+                        sr.Close()
+                    Finally
+                        response.Close()
+                    End Try
                     mainanswer = mainanswer.Replace(vbCr, "")
                     mainanswer = mainanswer.Replace(vbLf, "")
                     mainanswer = mainanswer.Replace(vbCrLf, "")
@@ -90,14 +96,19 @@ Public Class WebRead
                                 SyncLock GNo
 
                                     trans = con1.BeginTransaction(IsolationLevel.ReadCommitted)
-                                    startno = FindNextANo("outbox")
-                                    tcom1 = New OleDbCommand("insert into outbox values(" & startno & ",?,?,'" & Now & "',?," & priority & ",'Pending',0) ", con1, trans)
-                                    tcom1.Parameters.AddWithValue("?", mob)
-                                    tcom1.Parameters.AddWithValue("?", messtr)
-                                    tcom1.Parameters.AddWithValue("?", channel)
-                                    tcom1.ExecuteNonQuery()
+                                    Try
+                                        startno = FindNextANo("outbox")
+                                        tcom1 = New OleDbCommand("insert into outbox values(" & startno & ",?,?,'" & Now & "',?," & priority & ",'Pending',0) ", con1, trans)
+                                        tcom1.Parameters.AddWithValue("?", mob)
+                                        tcom1.Parameters.AddWithValue("?", messtr)
+                                        tcom1.Parameters.AddWithValue("?", channel)
+                                        tcom1.ExecuteNonQuery()
 
-                                    trans.Commit()
+                                        trans.Commit()
+                                    Catch
+                                        trans.Rollback()
+                                        Throw
+                                    End Try
                                 End SyncLock
                             Next
                         Next
