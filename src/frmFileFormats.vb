@@ -38,9 +38,15 @@ Public Class frmFileFormats
         Else
             no = 5
         End If
-        Me.PictureBox1.Image = Image.FromFile(Me.fpath & "Excel" & no & ".jpg")
-        Me.PictureBox2.Image = Image.FromFile(Me.fpath & "CSV" & no & ".jpg")
-        Me.PictureBox3.Image = Image.FromFile(Me.fpath & "Text" & no & ".jpg")
+        SetImage(Me.PictureBox1, Me.fpath & "Excel" & no & ".jpg")
+        SetImage(Me.PictureBox2, Me.fpath & "CSV" & no & ".jpg")
+        SetImage(Me.PictureBox3, Me.fpath & "Text" & no & ".jpg")
+    End Sub
+
+    Private Sub SetImage(ByVal pb As PictureBox, ByVal path As String)
+        Dim old As Image = pb.Image
+        pb.Image = Image.FromFile(path)
+        If old IsNot Nothing Then old.Dispose()
     End Sub
     ''' <summary>
     ''' A switch raises CheckedChanged on both buttons, so CheckSelection runs twice with the same
