@@ -118,6 +118,15 @@ Module Globals
         End SyncLock
     End Sub
 
+    ''' <summary>The fields of one line of an imported CSV or text file; a field may be put in double quotes.</summary>
+    Function SplitCsvLine(ByVal line As String) As String()
+        Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(New IO.StringReader(line))
+            parser.SetDelimiters(",")
+            parser.HasFieldsEnclosedInQuotes = True
+            Return parser.ReadFields()
+        End Using
+    End Function
+
     ''' <summary>Doubles the single quotes of a value put inside a '...' SQL literal.</summary>
     Function Rep(ByVal s As String) As String
         Return Replace(s, "'", "''")

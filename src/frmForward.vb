@@ -147,13 +147,13 @@ Public Class frmForward
     End Sub
 
     ''' <summary>
-    ''' Keywords and groups are re-read on every activation. FillGroup clears chkgroup, so any
-    ''' ticked groups are lost at that point.
+    ''' Keywords and groups are re-read on every activation. FillGroup clears chkgroup, so it is
+    ''' left out while a forwarder is being added or edited, and the ticked groups stay.
     ''' </summary>
     Private Sub frmForward_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         WindowState = FormWindowState.Maximized
         FillKeyword()
-        FillGroup()
+        If savetool1.Enabled = False Then FillGroup()
     End Sub
 
     Private Sub frmForward_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -219,6 +219,8 @@ Public Class frmForward
                         ' active.
                         com = New OleDbCommand("insert into forwarder values('" & Replace(txtmobile.Text, "'", "''") & "'," & Val(txtstart.Text) & "," & Val(txtend.Text) & ",'" & Rep(txtappend.Text) & "','" & Replace(cmbchannel.Text, "'", "''") & "','" & Rep(cmbkeyword.Text) & "','" & Rep(str) & "',True," & chksendreply.Checked & " )", con)
                         com.ExecuteNonQuery()
+                    Else
+                        Exit Sub
                     End If
                 Else
                     ' Rows are keyed by mobileno, which edit mode locks, so only that row's other
@@ -360,8 +362,8 @@ Public Class frmForward
                 End If
                 str = dr!groupname
                 For i = 0 To chkgroup.Items.Count - 1
-                    ' Matches each group name as a substring of the stored quoted list.
-                    If str.Contains(chkgroup.Items(i)) Then
+                    ' Matches each group name as a whole quoted entry of the stored list.
+                    If str.Contains("'" & chkgroup.Items(i) & "'") Then
                         chkgroup.SetItemChecked(i, True)
                     End If
                 Next
@@ -375,7 +377,7 @@ Public Class frmForward
         End If
     End Sub
     Private Sub lsvforwarder_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lsvforwarder.KeyUp
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso deletetool1.Enabled Then
             DeleteRecord()
         End If
     End Sub
@@ -412,13 +414,15 @@ Public Class frmForward
     Private Sub ReadText()
         Dim sw As StreamReader
         sw = New StreamReader(filename)
+        Try
         ' The first line is a header and is skipped.
         sw.ReadLine()
         While Not sw.EndOfStream
             str = sw.ReadLine()
-            ' Splits on every comma. Quoted values get no special handling, so fields must not
-            ' contain commas. Each line needs at least nine fields, in table column order.
-            a = str.Split(",")
+            If str.Trim = "" Then Continue While
+            ' A field that holds commas, such as a list of groups, is put in double quotes. Each
+            ' line needs at least nine fields, in table column order.
+            a = SplitCsvLine(str)
             ' OleDb binds ? markers by position, so active must be added before reply. The
             ' parameter names are ignored.
             com = New OleDbCommand("insert into forwarder values('" & Replace(a(0), "'", "''") & "'," & Val(a(1)) & "," & Val(a(2)) & ",'" & Rep(a(3)) & "','" & Rep(a(4)) & "','" & Rep(a(5)) & "','" & Replace(a(6), "'", "''") & "',?,?)", con)
@@ -428,7 +432,9 @@ Public Class frmForward
             com.Parameters.Add("@reply", OleDbType.Boolean).Value = CBool(Trim(a(8)))
             com.ExecuteNonQuery()
         End While
-        sw.Close()
+        Finally
+            sw.Close()
+        End Try
     End Sub
     Private Sub ReadExcel()
         Dim m_xlApp As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.ApplicationClass

@@ -54,6 +54,15 @@ Public Class ListWindowTests
         Open(f)
         Assert.Contains("HR", f.chkgroup.Items.Cast(Of Object).Select(Function(o) o.ToString()))
         Assert.Contains("BAL", f.cmbkeyword.Items.Cast(Of Object).Select(Function(o) o.ToString()))
+        f.addtool1.PerformClick()
+        f.txtmobile.Text = "9876500001"
+        f.chkgroup.SetItemChecked(0, True)
+        f.savetool1.PerformClick()
+        Assert.Equal("Please Select Channel.", Said(0))
+        Open(f)
+        f.cmbchannel.Text = "Channel1"
+        f.savetool1.PerformClick()
+        Assert.Equal("'HR'", Scalar("select groupname from forwarder where mobileno='9876500001'"))
         f.Close()
     End Sub
 End Class
