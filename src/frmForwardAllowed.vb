@@ -75,6 +75,8 @@ Public Class frmForwardAllowed
             dr.Close()
         Catch ex As Exception
             MsgBox(ex.Message & vbNewLine & ex.StackTrace, , "Error")
+        Finally
+            If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
         End Try
     End Sub
     Private Sub frmForwardAllowed_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
@@ -148,8 +150,15 @@ Public Class frmForwardAllowed
                     Exit Sub
                 End If
             Else
-                ' Edit skips the duplicate check. The row is found by the values captured when
-                ' Edit was clicked.
+                If txtname.Text <> oldfname Or txtmobileno.Text <> oldmobno Then
+                    exist = False
+                    CheckAlready()
+                    If exist = True Then
+                        txtname.Focus()
+                        Exit Sub
+                    End If
+                End If
+                ' The row is found by the values captured when Edit was clicked.
                 com = New OleDbCommand("update forwardallowed set clientname=?,mobileno=? where clientname=? and mobileno=? ", con)
                 com.Parameters.AddWithValue("?", txtname.Text)
                 com.Parameters.AddWithValue("?", txtmobileno.Text)
@@ -261,7 +270,7 @@ Public Class frmForwardAllowed
     End Sub
 
     Private Sub lsvallowed_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lsvallowed.KeyUp
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso deletetool1.Enabled Then
             ' The Delete key asks for the same confirmation as the toolbar button.
             Call DeleteRecord()
         End If

@@ -161,6 +161,7 @@ Namespace Global.System.Data.OleDb
         Private ReadOnly Fields As New List(Of String)
         Private ReadOnly Rows As New List(Of Object())
         Private Current As Integer = -1
+        Private Closed As Boolean
         Private ReadOnly Names As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
 
         Friend Sub New(ByVal c As SqliteCommand)
@@ -208,7 +209,14 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Close()
             Current = Rows.Count
+            Closed = True
         End Sub
+
+        Public ReadOnly Property IsClosed() As Boolean
+            Get
+                Return Closed
+            End Get
+        End Property
 
         Public Sub Dispose() Implements IDisposable.Dispose
             Close()
