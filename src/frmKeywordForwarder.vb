@@ -123,7 +123,7 @@ Public Class frmKeywordForwarder
     Private Sub frmKeywordForwarder_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         WindowState = FormWindowState.Maximized
         FillKeyword()
-        FillGroup()
+        If savetool1.Enabled = False Then FillGroup()
     End Sub
     Private Sub frmKeywordForwarder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
@@ -186,6 +186,8 @@ Public Class frmKeywordForwarder
                     com.Parameters.AddWithValue("@wordname", txtkeyword.Text)
                     com.Parameters.AddWithValue("@channel", cmbchannel.Text)
                     com.ExecuteNonQuery()
+                Else
+                    Exit Sub
                 End If
             Else
                 com = New OleDb.OleDbCommand("update keyforwarder set AppendText='" & Rep(txtappend.Text) & "',Channel=?,keyword='" & Rep(cmbkeyword.Text) & "',groupname='" & Rep(str) & "',reply=" & chksendreply.Checked & " where wordname=? ", con)
@@ -301,7 +303,7 @@ Public Class frmKeywordForwarder
                     
                     str = dr.Item("groupname")
                     For i = 0 To chkgroup.Items.Count - 1
-                        If str.Contains(chkgroup.Items(i)) Then
+                        If str.Contains("'" & chkgroup.Items(i) & "'") Then
                             chkgroup.SetItemChecked(i, True)
                         End If
                     Next
@@ -314,7 +316,7 @@ Public Class frmKeywordForwarder
         End If
     End Sub
     Private Sub lsvforwarder_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lsvforwarder.KeyUp
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso deletetool1.Enabled Then
             DeleteRecord()
         End If
     End Sub
@@ -347,10 +349,12 @@ Public Class frmKeywordForwarder
     End Sub
     Private Sub ReadText()
         Dim objreader As New IO.StreamReader(filename)
+        Try
         objreader.ReadLine()
         Do While objreader.EndOfStream = False
             str = objreader.ReadLine
-            a = str.Split(",")
+            If str.Trim = "" Then Continue Do
+            a = SplitCsvLine(str)
             com = New OleDb.OleDbCommand("insert into keyforwarder values(?,'" & Rep(a(1)) & "','" & Rep(a(2)) & "','" & Rep(a(3)) & "',?,?,?)", con)
             com.Parameters.AddWithValue("@wordname", a(0))
             com.Parameters.AddWithValue("@groupname", a(4))
@@ -358,7 +362,9 @@ Public Class frmKeywordForwarder
             com.Parameters.AddWithValue("@reply", CBool(a(6)))
             com.ExecuteNonQuery()
         Loop
-        objreader.Close()
+        Finally
+            objreader.Close()
+        End Try
     End Sub
     Private Sub ReadExcel()
         Dim app As New Microsoft.Office.Interop.Excel.Application
