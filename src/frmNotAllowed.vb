@@ -75,6 +75,7 @@ Public Class frmNotAllowed
             ' The reader is closed before any other command runs on the shared connection.
             dr.Close()
         Catch ex As Exception
+            If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
             MsgBox(ex.Message + vbNewLine + ex.StackTrace, MsgBoxStyle.OkOnly, "Error")
         End Try
     End Sub
@@ -153,6 +154,14 @@ Public Class frmNotAllowed
                     Exit Sub
                 End If
             Else
+                If txtname.Text <> oldfname Or txtmobileno.Text <> oldmobno Then
+                    exist = False
+                    CheckAlready()
+                    If exist = True Then
+                        txtname.Focus()
+                        Exit Sub
+                    End If
+                End If
                 ' OleDb binds ? by position, not by name, so the four parameters must be added in
                 ' this order. The old pair, captured on Edit, picks out the row.
                 com = New OleDbCommand("update notallowedusers set clientname=?,mobileno=? where clientname=? and mobileno=? ", con)
@@ -294,7 +303,7 @@ Public Class frmNotAllowed
     End Sub
 
     Private Sub lsvnotallowed_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lsvnotallowed.KeyUp
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso deletetool1.Enabled Then
             DeleteRecord()
         End If
     End Sub
