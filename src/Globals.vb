@@ -118,6 +118,14 @@ Module Globals
         End SyncLock
     End Sub
 
+    ''' <summary>A field of an exported CSV or text line, put in double quotes when it holds a comma, a quote or a line break.</summary>
+    Function CsvField(ByVal s As String) As String
+        If s.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            Return """" & s.Replace("""", """""") & """"
+        End If
+        Return s
+    End Function
+
     ''' <summary>The fields of one line of an imported CSV or text file; a field may be put in double quotes.</summary>
     Function SplitCsvLine(ByVal line As String) As String()
         Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(New IO.StringReader(line))

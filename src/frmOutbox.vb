@@ -98,7 +98,7 @@ Public Class frmOutbox
             ' rows shown.
             com1 = New OleDbCommand(cntquery, con)
             lblcnt.Text = com1.ExecuteScalar & " Records"
-            dgvOutbox.Rows(0).Cells(0).Value = False
+            If dgvOutbox.Rows.Count > 0 Then dgvOutbox.Rows(0).Cells(0).Value = False
             RefreshCaption()
         Catch ex As Exception
         End Try
@@ -256,9 +256,9 @@ Public Class frmOutbox
                     vals(i) = ""
                 End If
             Next
-            str = vals(0)
+            str = CsvField(vals(0))
             For i = 1 To dr.FieldCount - 1
-                str = str & "," & vals(i)
+                str = str & "," & CsvField(vals(i))
             Next
             fn.WriteLine(str)
         End While
@@ -283,6 +283,7 @@ Public Class frmOutbox
         info.CopyTo(filename, True)
         'create excel 
         xlapp = New Microsoft.Office.Interop.Excel.ApplicationClass()
+        Try
         'open excel 
         xlwb = xlapp.Workbooks.Open(filename)
         xlsheet = xlwb.ActiveSheet()
@@ -309,7 +310,12 @@ Public Class frmOutbox
         'close the excel workbook 
         xlwb.Save()
         xlwb.Close()
-        xlapp.Quit()
+        Catch
+            If xlwb IsNot Nothing Then xlwb.Close(False)
+            Throw
+        Finally
+            xlapp.Quit()
+        End Try
         xlsheet = Nothing
         xlwb = Nothing
         xlapp = Nothing
@@ -496,7 +502,7 @@ Public Class frmOutbox
     End Sub
 
     Private Sub cmdnext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdnext.Click
-        If pgnum <= totpg Then
+        If pgnum < totpg Then
             pgnum = pgnum + 1
             If pgnum = totpg Then
                 If pgnum = totpg Then
@@ -504,11 +510,10 @@ Public Class frmOutbox
                 Else
                     lblrec.Text = ((pgnum - 1) * OutCount + 1 & " To & " & (pgnum) * OutCount)
                 End If
-                ' The inner query takes the oldest totrow-(pgnum-1)*OutCount rows in ascending
-                ' order, and the outer query turns them back to newest first. For example, with 45
-                ' rows, OutCount 20 and pgnum 3, the inner query returns 5 rows. totrow counts the
-                ' whole table, while the inner query is limited to today's date.
-                query = "select top " & OutCount & " * from [Select top " & totrow - (pgnum - 1) * OutCount & " * from outbox where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono ASC;]. as t1 order by autono DESC"
+                ' The subquery takes the newest (pgnum-1)*OutCount rows for today, and the outer
+                ' query keeps today's remaining rows, newest first. For example, with 45 rows,
+                ' OutCount 20 and pgnum 3, the subquery skips 40 rows and 5 remain.
+                query = "select top " & OutCount & " * from outbox where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' and autono not in (select top " & (pgnum - 1) * OutCount & " autono from outbox where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono DESC) order by autono DESC"
             ElseIf pgnum < totpg Then
 
                 If pgnum = totpg Then
@@ -530,9 +535,13 @@ Public Class frmOutbox
         Else
             lblrec.Text = "1 To & " & count
         End If
-        ' This is the same remainder calculation as the last branch of cmdnext, with pgnum forced
-        ' to totpg.
-        query = "select top " & OutCount & " * from [Select top " & totrow - (pgnum - 1) * OutCount & " * from outbox where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono ASC; ]. as t1 order by autono DESC"
+        ' This is the same query as the last branch of cmdnext, with pgnum forced to totpg; with
+        ' one page or none it is the first page's query.
+        If pgnum > 1 Then
+            query = "select top " & OutCount & " * from outbox where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' and autono not in (select top " & (pgnum - 1) * OutCount & " autono from outbox where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono DESC) order by autono DESC"
+        Else
+            query = "select top " & OutCount & " * from outbox where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono DESC"
+        End If
         ShowGridView()
     End Sub
 

@@ -55,7 +55,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
             MiniExcel.SaveAs(FileName, book, False, overwriteFile:=True)
         End Sub
 
-        Public Sub Close()
+        Public Sub Close(Optional ByVal saveChanges As Boolean = False)
         End Sub
     End Class
 
