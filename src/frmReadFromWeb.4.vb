@@ -48,7 +48,7 @@ Partial Public Class frmReadFromWeb
         dr2 = com2.ExecuteReader
         If dr2.Read Then
             chk1.Checked = True
-            Panel1.Show()
+            If chk1.Checked Then Panel1.Show()
             txtmobid1.Text = dr2("imeino")
             txtuser1.Text = dr2("username")
             txtpass1.Text = dr2("password")
@@ -64,8 +64,10 @@ Partial Public Class frmReadFromWeb
         com = New OleDbCommand("select * from webinbox where autono=2", con)
         dr = com.ExecuteReader
         If dr.Read Then
+            Dim saved As OleDbDataReader = dr
             chk2.Checked = True
-            Panel2.Show()
+            dr = saved
+            If chk2.Checked Then Panel2.Show()
             txtmobid2.Text = dr("imeino")
             txtuser2.Text = dr("username")
             txtpass2.Text = dr("password")
@@ -83,7 +85,7 @@ Partial Public Class frmReadFromWeb
         dr2 = com2.ExecuteReader
         If dr2.Read Then
             chk3.Checked = True
-            Panel3.Show()
+            If chk3.Checked Then Panel3.Show()
             txtmobid3.Text = dr2("imeino")
             txtuser3.Text = dr2("username")
             txtpass3.Text = dr2("password")
@@ -100,8 +102,10 @@ Partial Public Class frmReadFromWeb
         com = New OleDbCommand("select * from webinbox where autono=4", con)
         dr = com.ExecuteReader
         If dr.Read Then
+            Dim saved As OleDbDataReader = dr
             chk4.Checked = True
-            Panel4.Show()
+            dr = saved
+            If chk4.Checked Then Panel4.Show()
             txtmobid4.Text = dr("imeino")
             txtuser4.Text = dr("username")
             txtpass4.Text = dr("password")
@@ -119,7 +123,7 @@ Partial Public Class frmReadFromWeb
         dr2 = com2.ExecuteReader
         If dr2.Read Then
             chk5.Checked = True
-            Panel5.Show()
+            If chk5.Checked Then Panel5.Show()
             txtmobid5.Text = dr2("imeino")
             txtuser5.Text = dr2("username")
             txtpass5.Text = dr2("password")
@@ -136,8 +140,10 @@ Partial Public Class frmReadFromWeb
         com = New OleDbCommand("select * from webinbox where autono=6", con)
         dr = com.ExecuteReader
         If dr.Read Then
+            Dim saved As OleDbDataReader = dr
             chk6.Checked = True
-            Panel6.Show()
+            dr = saved
+            If chk6.Checked Then Panel6.Show()
             txtmobid6.Text = dr("imeino")
             txtuser6.Text = dr("username")
             txtpass6.Text = dr("password")
@@ -155,7 +161,7 @@ Partial Public Class frmReadFromWeb
         dr2 = com2.ExecuteReader
         If dr2.Read Then
             chk7.Checked = True
-            Panel7.Show()
+            If chk7.Checked Then Panel7.Show()
             txtmobid7.Text = dr2("imeino")
             txtuser7.Text = dr2("username")
             txtpass7.Text = dr2("password")
@@ -172,8 +178,10 @@ Partial Public Class frmReadFromWeb
         com = New OleDbCommand("select * from webinbox where autono=8", con)
         dr = com.ExecuteReader
         If dr.Read Then
+            Dim saved As OleDbDataReader = dr
             chk8.Checked = True
-            Panel8.Show()
+            dr = saved
+            If chk8.Checked Then Panel8.Show()
             txtmobid8.Text = dr("imeino")
             txtuser8.Text = dr("username")
             txtpass8.Text = dr("password")
@@ -190,7 +198,7 @@ Partial Public Class frmReadFromWeb
         dr2 = com2.ExecuteReader
         If dr2.Read Then
             chk9.Checked = True
-            Panel9.Show()
+            If chk9.Checked Then Panel9.Show()
             txtmobid9.Text = dr2("imeino")
             txtuser9.Text = dr2("username")
             txtpass9.Text = dr2("password")
@@ -207,8 +215,10 @@ Partial Public Class frmReadFromWeb
         com = New OleDbCommand("select * from webinbox where autono=10", con)
         dr = com.ExecuteReader
         If dr.Read Then
+            Dim saved As OleDbDataReader = dr
             chk10.Checked = True
-            Panel10.Show()
+            dr = saved
+            If chk10.Checked Then Panel10.Show()
             txtmobid10.Text = dr("imeino")
             txtuser10.Text = dr("username")
             txtpass10.Text = dr("password")
@@ -284,6 +294,7 @@ Partial Public Class frmReadFromWeb
                 End If
                 dr.Close()
             Else
+                dr1.Close()
                 MsgBox("No Device Connected at Channel1", MsgBoxStyle.OkOnly, "No Device")
                 Panel1.Hide()
                 chk1.Checked = False
@@ -299,11 +310,15 @@ Partial Public Class frmReadFromWeb
         txtstatus1.Text = LoginStatus(txtuser1.Text, txtpass1.Text, txtmobid1.Text)
         com1 = New OleDbCommand("Select * from webinbox where autono=1", con)
         dr1 = com1.ExecuteReader
+        Try
         If dr1.Read Then
             com = New OleDbCommand("update webinbox set imeino=?,username=?,[password]=?,fetchsize=?,queuesize=?,webdelay=?,queuedelay=?,channel=?,priority=? where autono = 1 ", con)
         Else
             com = New OleDbCommand("insert into webinbox values (1,?,?,?,?,?,?,?,?,?) ", con)
         End If
+        Finally
+            dr1.Close()
+        End Try
         com.Parameters.AddWithValue("@imeino", txtmobid1.Text)
         com.Parameters.AddWithValue("@username", txtuser1.Text)
         com.Parameters.AddWithValue("@password", txtpass1.Text)
@@ -314,12 +329,11 @@ Partial Public Class frmReadFromWeb
         com.Parameters.AddWithValue("@channel", cmbchannel1.Text)
         com.Parameters.AddWithValue("@priority", cmbpriority1.Text)
         com.ExecuteNonQuery()
-        dr1.Close()
     End Sub
 
     Public Function LoginStatus(ByVal username, ByVal password, ByVal mobileid) As String
         newurl = "http://www.sms-gateway.example:8080/BlackBerryWebSMS/Mobilelogin.jsp"
-        logindata = "username=" + username + "&password=" + password + "&pinid=" + mobileid
+        logindata = "username=" + Uri.EscapeDataString(CStr(username)) + "&password=" + Uri.EscapeDataString(CStr(password)) + "&pinid=" + Uri.EscapeDataString(CStr(mobileid))
         'Convert logindata string into bytes array
         Dim byteArray() As Byte
         Dim encoding As New System.Text.ASCIIEncoding
@@ -344,6 +358,7 @@ Partial Public Class frmReadFromWeb
             End If
             LoginStatus = returnstr
         Catch e As Exception
+            LoginStatus = "UnSuccessful"
             MsgBox(e.ToString + e.StackTrace)
         End Try
 
@@ -371,6 +386,7 @@ Partial Public Class frmReadFromWeb
                 End If
                 dr.Close()
             Else
+                dr1.Close()
                 MsgBox("No Device Connected at Channel2", MsgBoxStyle.OkOnly, "No Device")
                 Panel2.Hide()
                 chk2.Checked = False
@@ -404,6 +420,7 @@ Partial Public Class frmReadFromWeb
                 End If
                 dr.Close()
             Else
+                dr1.Close()
                 MsgBox("No Device Connected at Channel3", MsgBoxStyle.OkOnly, "No Device")
                 Panel3.Hide()
                 chk3.Checked = False

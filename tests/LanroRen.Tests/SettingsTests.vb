@@ -76,20 +76,23 @@ Public Class SettingsTests
     <Fact>
     Sub WebLoginAndStartReadBringTheAccountsMessagesIntoTheOutbox()
         Dim folder As String = WebGateway()
-        File.WriteAllText(Path.Combine(folder, "accounts.txt"), "demo,secret,111" & vbLf)
+        File.WriteAllText(Path.Combine(folder, "accounts.txt"), "demo,top&secret+1,111" & vbLf)
         Directory.CreateDirectory(Path.Combine(folder, "spool", "demo"))
         File.WriteAllText(Path.Combine(folder, "spool", "demo", "1.txt"), "9876500001,9876500002" & vbLf & "Hello web")
         File.WriteAllText(Path.Combine(folder, "spool", "demo", "2.txt"), "9876500003" & vbLf & "Second")
         Exec("insert into portsetting values('Channel1','111','/dev/ttyUSB8',9600,8,1,0)")
+        Exec("insert into portsetting values('Channel2','222','/dev/ttyUSB9',9600,8,1,0)")
+        Exec("insert into webinbox values(2,'222','other','pw',5,100,500,500,'Channel1',50)")
         Dim f As New frmReadFromWeb
         Open(f)
+        Assert.Equal("other", f.txtuser2.Text)
         f.chk1.Checked = True
         f.txtuser1.Text = "demo" : f.txtpass1.Text = "wrong"
         f.txtfetch1.Text = "5" : f.txtmaxqsize1.Text = "100" : f.txtwebdelay1.Text = "500" : f.txtqdelay1.Text = "500"
         f.cmbchannel1.Text = "Channel2" : f.cmbpriority1.Text = "60"
         f.cmdlogin1.PerformClick()
         Assert.Equal("UnSuccessful", f.txtstatus1.Text)
-        f.txtpass1.Text = "secret"
+        f.txtpass1.Text = "top&secret+1"
         f.cmdlogin1.PerformClick()
         Assert.Equal("Successful", f.txtstatus1.Text)
         f.cmdstartread.PerformClick()
