@@ -13,6 +13,7 @@ Partial Public Class frmReadFromWeb
         ' insert.
         com1 = New OleDb.OleDbCommand("Select * from webinbox where autono=2", con)
         dr1 = com1.ExecuteReader
+        Try
 
         If dr1.Read = True Then
             com = New OleDb.OleDbCommand("update webinbox set imeino=?,username=?,[password]=?,fetchsize=?,queuesize=?," & _
@@ -41,7 +42,9 @@ Partial Public Class frmReadFromWeb
 
         com.ExecuteNonQuery()
 
-        dr1.Close()
+        Finally
+            dr1.Close()
+        End Try
 
 
     End Sub
@@ -54,6 +57,7 @@ Partial Public Class frmReadFromWeb
 
         com1 = New OleDb.OleDbCommand("Select * from webinbox where autono=3", con)
         dr1 = com1.ExecuteReader
+        Try
 
         If dr1.Read = True Then
             com = New OleDb.OleDbCommand("update webinbox set imeino=?,username=?,[password]=?,fetchsize=?,queuesize=?," & _
@@ -75,7 +79,9 @@ Partial Public Class frmReadFromWeb
 
         com.ExecuteNonQuery()
 
-        dr1.Close()
+        Finally
+            dr1.Close()
+        End Try
 
     End Sub
 
@@ -176,6 +182,7 @@ Partial Public Class frmReadFromWeb
                 dr.Close()
             Else
                 ' Nothing is set up at Channel4, so the panel stays hidden.
+                dr1.Close()
                 MsgBox("No Device Connected at Channel4", MsgBoxStyle.OkOnly, "No Device")
                 Panel4.Hide()
                 ' Setting Checked in code raises CheckedChanged again. That second call takes the
@@ -222,6 +229,7 @@ Partial Public Class frmReadFromWeb
 
                 dr.Close()
             Else
+                dr1.Close()
                 MsgBox("No Device Connected at Channel5", MsgBoxStyle.OkOnly, "No Device")
                 Panel5.Hide()
                 ' This triggers CheckedChanged again, which hides panel 5.
@@ -264,6 +272,7 @@ Partial Public Class frmReadFromWeb
 
                 dr.Close()
             Else
+                dr1.Close()
                 MsgBox("No Device Connected at Channel6", MsgBoxStyle.OkOnly, "No Device")
                 Panel6.Hide()
                 chk6.Checked = False
@@ -306,6 +315,7 @@ Partial Public Class frmReadFromWeb
 
                 dr.Close()
             Else
+                dr1.Close()
                 MsgBox("No Device Connected at Channel7", MsgBoxStyle.OkOnly, "No Device")
                 Panel7.Hide()
                 chk7.Checked = False
@@ -346,6 +356,7 @@ Partial Public Class frmReadFromWeb
 
                 dr.Close()
             Else
+                dr1.Close()
                 MsgBox("No Device Connected at Channel8", MsgBoxStyle.OkOnly, "No Device")
                 Panel8.Hide()
                 chk8.Checked = False
@@ -386,6 +397,7 @@ Partial Public Class frmReadFromWeb
 
                 dr.Close()
             Else
+                dr1.Close()
                 MsgBox("No Device Connected at Channel9", MsgBoxStyle.OkOnly, "No Device")
                 Panel9.Hide()
                 chk9.Checked = False
@@ -427,6 +439,7 @@ Partial Public Class frmReadFromWeb
 
                 dr.Close()
             Else
+                dr1.Close()
                 MsgBox("No Device Connected at Channel10", MsgBoxStyle.OkOnly, "No Device")
                 Panel10.Hide()
                 chk10.Checked = False
@@ -446,6 +459,7 @@ Partial Public Class frmReadFromWeb
 
         com1 = New OleDb.OleDbCommand("Select * from webinbox where autono=4", con)
         dr1 = com1.ExecuteReader
+        Try
 
         If dr1.Read = True Then
             com = New OleDb.OleDbCommand("update webinbox set imeino=?,username=?,[password]=?,fetchsize=?,queuesize=?," & _
@@ -470,7 +484,9 @@ Partial Public Class frmReadFromWeb
 
         com.ExecuteNonQuery()
 
-        dr1.Close()
+        Finally
+            dr1.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -481,6 +497,7 @@ Partial Public Class frmReadFromWeb
 
         com1 = New OleDb.OleDbCommand("Select * from webinbox where autono=5", con)
         dr1 = com1.ExecuteReader
+        Try
 
         If dr1.Read = True Then
             com = New OleDb.OleDbCommand("update webinbox set imeino=?,username=?,[password]=?,fetchsize=?,queuesize=?," & _
@@ -503,7 +520,9 @@ Partial Public Class frmReadFromWeb
 
         com.ExecuteNonQuery()
 
-        dr1.Close()
+        Finally
+            dr1.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -514,6 +533,7 @@ Partial Public Class frmReadFromWeb
 
         com1 = New OleDb.OleDbCommand("Select * from webinbox where autono=6", con)
         dr1 = com1.ExecuteReader
+        Try
 
         If dr1.Read = True Then
             com = New OleDb.OleDbCommand("update webinbox set imeino=?,username=?,[password]=?,fetchsize=?,queuesize=?," & _
@@ -536,7 +556,9 @@ Partial Public Class frmReadFromWeb
 
         com.ExecuteNonQuery()
 
-        dr1.Close()
+        Finally
+            dr1.Close()
+        End Try
     End Sub
 
 End Class
