@@ -17,6 +17,7 @@ Partial Public Class frmReadFromWeb
         ' inserted.
         com1 = New OleDbCommand("Select * from webinbox where autono=7", con)
         dr1 = com1.ExecuteReader()
+        Try
 
         If (dr1.Read) = True Then
             ' The brackets quote the password column name so it is not read as a keyword. The user
@@ -34,7 +35,9 @@ Partial Public Class frmReadFromWeb
         AddWebInboxParameters(txtmobid7.Text, txtpass7.Text, txtfetch7.Text, txtmaxqsize7.Text, txtwebdelay7.Text, txtqdelay7.Text, cmbchannel7.Text, cmbpriority7.Text)
         com.ExecuteNonQuery()
         ' The reader on com1 is still open while com executes and is closed only afterwards.
-        dr1.Close()
+        Finally
+            dr1.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -45,6 +48,7 @@ Partial Public Class frmReadFromWeb
 
         com1 = New OleDbCommand("Select * from webinbox where autono=8", con)
         dr1 = com1.ExecuteReader()
+        Try
         If (dr1.Read) = True Then
             com = New OleDbCommand("update webinbox set imeino=?,username='" & Rep(txtuser8.Text) & "',[password]=?,fetchsize=?,queuesize=?,webdelay=?,queuedelay=?,channel=?,priority=? where autono = 8 ", con)
         Else
@@ -52,7 +56,9 @@ Partial Public Class frmReadFromWeb
         End If
         AddWebInboxParameters(txtmobid8.Text, txtpass8.Text, txtfetch8.Text, txtmaxqsize8.Text, txtwebdelay8.Text, txtqdelay8.Text, cmbchannel8.Text, cmbpriority8.Text)
         com.ExecuteNonQuery()
-        dr1.Close()
+        Finally
+            dr1.Close()
+        End Try
     End Sub
 
     Private Sub cmdlogin9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdlogin9.Click
@@ -60,6 +66,7 @@ Partial Public Class frmReadFromWeb
 
         com1 = New OleDbCommand("Select * from webinbox where autono=9", con)
         dr1 = com1.ExecuteReader()
+        Try
         If (dr1.Read) = True Then
             com = New OleDbCommand("update webinbox set imeino=?,username='" & Rep(txtuser9.Text) & "',[password]=?,fetchsize=?,queuesize=?,webdelay=?,queuedelay=?,channel=?,priority=? where autono = 9 ", con)
         Else
@@ -67,13 +74,16 @@ Partial Public Class frmReadFromWeb
         End If
         AddWebInboxParameters(txtmobid9.Text, txtpass9.Text, txtfetch9.Text, txtmaxqsize9.Text, txtwebdelay9.Text, txtqdelay9.Text, cmbchannel9.Text, cmbpriority9.Text)
         com.ExecuteNonQuery()
-        dr1.Close()
+        Finally
+            dr1.Close()
+        End Try
     End Sub
 
     Private Sub cmdlogin10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdlogin10.Click
         txtstatus10.Text = LoginStatus(txtuser10.Text, txtpass10.Text, txtmobid10.Text)
         com1 = New OleDbCommand("Select * from webinbox where autono=10", con)
         dr1 = com1.ExecuteReader()
+        Try
         If (dr1.Read) = True Then
             com = New OleDbCommand("update webinbox set imeino=?,username='" & Rep(txtuser10.Text) & "',[password]=?,fetchsize=?,queuesize=?,webdelay=?,queuedelay=?,channel=?,priority=? where autono = 10 ", con)
         Else
@@ -81,7 +91,9 @@ Partial Public Class frmReadFromWeb
         End If
         AddWebInboxParameters(txtmobid10.Text, txtpass10.Text, txtfetch10.Text, txtmaxqsize10.Text, txtwebdelay10.Text, txtqdelay10.Text, cmbchannel10.Text, cmbpriority10.Text)
         com.ExecuteNonQuery()
-        dr1.Close()
+        Finally
+            dr1.Close()
+        End Try
     End Sub
 
     ''' <summary>
