@@ -118,6 +118,11 @@ Module Globals
         End SyncLock
     End Sub
 
+    ''' <summary>A date as Jet reads it between #...#: month first, whatever the regional settings.</summary>
+    Function JetDate(ByVal d As Date) As String
+        Return d.ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+    End Function
+
     ''' <summary>A field of an exported CSV or text line, put in double quotes when it holds a comma, a quote or a line break.</summary>
     Function CsvField(ByVal s As String) As String
         If s.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then

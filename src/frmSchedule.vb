@@ -210,6 +210,7 @@ Public Class frmSchedule
         For Each li In lviCheckedItems
             mobile = li.SubItems(2).Text
             strdt = li.SubItems(4).Text
+            If IsDate(strdt) Then strdt = JetDate(CDate(strdt))
             strtime = li.SubItems(5).Text
 
             ' Rows are identified by mobile number, date and time. The date and time are placed
@@ -218,11 +219,9 @@ Public Class frmSchedule
             Com1.Parameters.AddWithValue("@mobileno", mobile)
             dr1 = Com1.ExecuteReader
 
-            dr1.Read()
-
             ' Only "UnProcessed" rows are paused; processed or already paused rows keep their
             ' status. The update changes every row with the same mobile, date and time.
-            If dr1("status") = "UnProcessed" Then
+            If dr1.Read() AndAlso Not IsDBNull(dr1("status")) AndAlso dr1("status") = "UnProcessed" Then
                 Com = New OleDbCommand("update schedulesms set status='Pause' where mobileno=? and scheduledate like #" & strdt & "# and scheduletime like #" & strtime & "# ", con)
                 Com.Parameters.AddWithValue("@mobileno", mobile)
                 Com.ExecuteNonQuery()
@@ -242,16 +241,15 @@ Public Class frmSchedule
         For Each li In lviCheckedItems
             mobile = li.SubItems(2).Text
             strdt = li.SubItems(4).Text
+            If IsDate(strdt) Then strdt = JetDate(CDate(strdt))
             strtime = li.SubItems(5).Text
 
             Com1 = New OleDbCommand("select status from schedulesms where mobileno=? and scheduledate like #" & strdt & "# and scheduletime like #" & strtime & "# ", con)
             Com1.Parameters.AddWithValue("@mobileno", mobile)
             dr1 = Com1.ExecuteReader
 
-            dr1.Read()
-
             ' Only paused rows go back to "UnProcessed".
-            If dr1("status") = "Pause" Then
+            If dr1.Read() AndAlso Not IsDBNull(dr1("status")) AndAlso dr1("status") = "Pause" Then
                 Com = New OleDbCommand("update schedulesms set status='UnProcessed' where mobileno=? and scheduledate like #" & strdt & "# and scheduletime like #" & strtime & "# ", con)
                 Com.Parameters.AddWithValue("@mobileno", mobile)
                 Com.ExecuteNonQuery()
@@ -317,7 +315,7 @@ Public Class frmSchedule
             For i = 0 To dr.FieldCount - 1
                 If dr(i).ToString <> Nothing Then
                     ' a holds eight slots (0 to 7), one for each selected column.
-                    a(i) = CStr(dr(i))
+                    a(i) = CsvField(CStr(dr(i)))
                 Else
                     a(i) = ""
                 End If
@@ -339,7 +337,7 @@ Public Class frmSchedule
 
     Private Sub WriteExcel()
         Dim ApXL As New Microsoft.Office.Interop.Excel.Application
-        Dim WbXL As Microsoft.Office.Interop.Excel.Workbook
+        Dim WbXL As Microsoft.Office.Interop.Excel.Workbook = Nothing
         Dim WsXL As Microsoft.Office.Interop.Excel.Worksheet
 
         ' The template is looked up in a Data folder at the project root, so "\bin\debug" is
@@ -348,6 +346,7 @@ Public Class frmSchedule
         Dim FL As New System.IO.FileInfo(xlpath)
 
         ' The chosen file is overwritten with the template, keeping its first row and layout.
+        Try
         FL.CopyTo(filename, True)
 
         WbXL = ApXL.Workbooks.Open(filename)
@@ -382,9 +381,12 @@ Public Class frmSchedule
 
         WbXL.Save()
         WbXL.Close()
-        ApXL.Quit()
-        WsXL = Nothing
         WbXL = Nothing
+        Finally
+            If WbXL IsNot Nothing Then WbXL.Close(False)
+            ApXL.Quit()
+        End Try
+        WsXL = Nothing
         ApXL = Nothing
     End Sub
 
