@@ -74,6 +74,7 @@ Public Class frmAllowed
             Loop
             dr.Close()
         Catch ex As Exception
+            If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
             MsgBox(ex.Message & vbNewLine & ex.StackTrace, , "Error")
         End Try
     End Sub
@@ -143,6 +144,14 @@ Public Class frmAllowed
                     Exit Sub
                 End If
             Else
+                If txtname.Text <> oldfname Or txtmobileno.Text <> oldmobno Then
+                    exist = False
+                    CheckAlready()
+                    If exist = True Then
+                        txtname.Focus()
+                        Exit Sub
+                    End If
+                End If
                 ' The row is found by the name and number captured when Edit was clicked, not by
                 ' the new text.
                 com = New OleDb.OleDbCommand("update allowedusers set clientname=?,mobileno=? where clientname=? and mobileno=? ", con)
@@ -248,7 +257,7 @@ Public Class frmAllowed
         SortRecord(e.Column)
     End Sub
     Private Sub lsvallowed_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lsvallowed.KeyUp
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso deletetool1.Enabled Then
             DeleteRecord()
         End If
     End Sub
