@@ -107,9 +107,7 @@ Public Class frmFailure
             com1 = New OleDbCommand(cntquery, con)
             lblcnt.Text = com1.ExecuteScalar & " Records"
 
-            ' When the result has no rows, this line throws. The empty Catch then ends the method,
-            ' so RefreshCaption is skipped for an empty grid.
-            dgvFailure.Rows(0).Cells(0).Value = False
+            If dgvFailure.Rows.Count > 0 Then dgvFailure.Rows(0).Cells(0).Value = False
 
             RefreshCaption()
         Catch ex As Exception
@@ -341,9 +339,9 @@ Public Class frmFailure
                     a(i) = ""
                 End If
             Next
-            str = a(0)
+            str = CsvField(a(0))
             For i = 1 To dr.FieldCount - 1
-                str = str & "," & a(i)
+                str = str & "," & CsvField(a(i))
             Next
             sw.WriteLine(str)
         End While
@@ -368,6 +366,7 @@ Public Class frmFailure
         ' place.
         f.CopyTo(filename, True)
 
+        Try
         oBook = oExcel.Workbooks.Open(filename)
         oBooks = oExcel.Workbooks
         oSheet = oBook.ActiveSheet()
@@ -390,8 +389,13 @@ Public Class frmFailure
         oSheet = Nothing
         oBook.Save()
         oBook.Close()
+        Catch
+            If oBook IsNot Nothing Then oBook.Close(False)
+            Throw
+        Finally
+            oExcel.Quit()
+        End Try
         oBooks = Nothing
-        oExcel.Quit()
         oBook = Nothing
         oExcel = Nothing
     End Sub
@@ -569,7 +573,7 @@ Public Class frmFailure
 
     Private Sub cmdnext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdnext.Click
 
-        If pgnum <= totpg Then
+        If pgnum < totpg Then
             pgnum = pgnum + 1
             If pgnum = totpg Then
                 If pgnum = totpg Then
@@ -577,11 +581,10 @@ Public Class frmFailure
                 Else
                     lblrec.Text = (pgnum - 1) * FailCount + 1 & " To & " & pgnum * FailCount
                 End If
-                ' This is the last page, taken from the oldest end. The inner query takes the
-                ' totrow-(pgnum-1)*FailCount oldest rows and the outer query shows at most
-                ' FailCount of them, newest first. For example, totrow 45, FailCount 20 and pgnum
-                ' 3 give an inner count of 5.
-                query = "select top " & CStr(FailCount) & " * from [Select top " & CStr(totrow - ((pgnum - 1) * FailCount)) & " * from NotSend where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono ASC;]. as t1 order by autono DESC"
+                ' This is the last page. The subquery takes the newest (pgnum-1)*FailCount rows
+                ' for today, and the outer query keeps today's remaining rows, newest first. For
+                ' example, 45 rows, FailCount 20 and pgnum 3 leave 5 rows.
+                query = "select top " & FailCount & " * from NotSend where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' and autono not in (select top " & (pgnum - 1) * FailCount & " autono from NotSend where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono DESC) order by autono DESC"
             ElseIf pgnum < totpg Then
                 If pgnum = totpg Then
                     lblrec.Text = (pgnum - 1) * FailCount + 1 & " To & " & count
@@ -600,8 +603,12 @@ Public Class frmFailure
         Else
             lblrec.Text = "1 To & " & count
         End If
-
-        query = "select top " & CStr(FailCount) & " * from [Select top " & CStr(totrow - ((pgnum - 1) * FailCount)) & " * from NotSend where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono ASC; ]. as t1 order by autono DESC"
+        ' The same query as the last branch of cmdnext; with one page or none, the first page's.
+        If pgnum > 1 Then
+            query = "select top " & FailCount & " * from NotSend where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' and autono not in (select top " & (pgnum - 1) * FailCount & " autono from NotSend where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono DESC) order by autono DESC"
+        Else
+            query = "select top " & FailCount & " * from NotSend where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono DESC"
+        End If
         ShowGridView()
     End Sub
 

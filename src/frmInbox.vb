@@ -99,7 +99,7 @@ Public Class frmInbox
 
             com1 = New OleDbCommand(cntquery, con)
             lblcnt.Text = com1.ExecuteScalar & " Records"
-            dgvInbox.Rows(0).Cells(0).Value = False
+            If dgvInbox.Rows.Count > 0 Then dgvInbox.Rows(0).Cells(0).Value = False
             RefreshCaption()
         Catch ex As Exception
         End Try
@@ -269,9 +269,9 @@ Public Class frmInbox
                 Else : values(i) = ""
                 End If
             Next
-            str = values(0)
+            str = CsvField(values(0))
             For i = 1 To dr.FieldCount - 1
-                str = str & "," & values(i)
+                str = str & "," & CsvField(values(i))
             Next
             sw.WriteLine(str)
         End While
@@ -293,6 +293,7 @@ Public Class frmInbox
         Dim exBook As Microsoft.Office.Interop.Excel.Workbook
         Dim exSheet As Microsoft.Office.Interop.Excel.Worksheet
 
+        Try
         exBook = exApp.Workbooks.Open(filename)
         exSheet = exBook.ActiveSheet
 
@@ -318,7 +319,12 @@ Public Class frmInbox
 
         'Close the workbook and quit executable
         exBook.Close()
-        exApp.Quit()
+        Catch
+            If exBook IsNot Nothing Then exBook.Close(False)
+            Throw
+        Finally
+            exApp.Quit()
+        End Try
 
         'Clean up memory used by COM objects
         exSheet = Nothing
@@ -554,7 +560,7 @@ Public Class frmInbox
     End Sub
 
     Private Sub cmdnext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdnext.Click
-        If pgnum <= totpg Then
+        If pgnum < totpg Then
             pgnum += 1
             If pgnum = totpg Then
                 If pgnum = totpg Then
@@ -562,10 +568,10 @@ Public Class frmInbox
                 Else
                     lblrec.Text = ((pgnum - 1) * InCount) + 1 & " To & " & pgnum * InCount
                 End If
-                ' The inner query takes the oldest totrow-(pgnum-1)*InCount rows and the outer
-                ' query shows them newest first. With totrow 45, InCount 20 and pgnum 3, the inner
-                ' query takes 5 rows.
-                query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Received where Format (createddttime, 'Short Date') ='" & Now.Date & "' order by autono ASC;]. as t1 order by autono DESC"
+                ' The subquery takes the newest (pgnum-1)*InCount rows for today, and the outer
+                ' query keeps today's remaining rows, newest first. With 45 rows, InCount 20 and
+                ' pgnum 3, the subquery skips 40 rows and 5 remain.
+                query = "select top " & InCount & " * from Received where Format (createddttime, 'Short Date') ='" & Now.Date & "' and autono not in (select top " & (pgnum - 1) * InCount & " autono from Received where Format (createddttime, 'Short Date') ='" & Now.Date & "' order by autono DESC) order by autono DESC"
             ElseIf pgnum < totpg Then
                 If pgnum = totpg Then
                     lblrec.Text = (((pgnum - 1) * InCount) + 1) & " To & " & count
@@ -586,9 +592,13 @@ Public Class frmInbox
         Else
             lblrec.Text = "1 To & " & count
         End If
-        ' This uses the same remainder query as the last branch of cmdnext. totrow comes from
-        ' Activated, so it must be set before this runs.
-        query = "select top " & InCount & " * from [Select top " & totrow - ((pgnum - 1) * InCount) & " * from Received where Format (createddttime, 'Short Date') ='" & Now.Date & "' order by autono ASC; ]. as t1 order by autono DESC"
+        ' This is the same query as the last branch of cmdnext, with pgnum forced to totpg; with
+        ' one page or none it is the first page's query. totpg comes from Activated.
+        If pgnum > 1 Then
+            query = "select top " & InCount & " * from Received where Format (createddttime, 'Short Date') ='" & Now.Date & "' and autono not in (select top " & (pgnum - 1) * InCount & " autono from Received where Format (createddttime, 'Short Date') ='" & Now.Date & "' order by autono DESC) order by autono DESC"
+        Else
+            query = "select top " & InCount & " * from Received where Format (createddttime, 'Short Date') ='" & Now.Date & "' order by autono DESC"
+        End If
         ShowGridView()
     End Sub
 

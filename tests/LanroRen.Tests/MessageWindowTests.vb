@@ -59,13 +59,15 @@ Public Class MessageWindowTests
     <Fact>
     Sub InboxExportsTheListedRowsToCsv()
         Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".csv")
+        AddReceived("9876500002", "Yes, at ""six""", Now.AddMinutes(-1))
         AddReceived("9876500001", "first", Now)
         Dim f As New frmInbox
         Open(f)
         AnswerFile(f.SaveFileDialog1, file)
         f.exporttool.PerformClick()
-        Assert.Equal(2, IO.File.ReadAllLines(file).Length)
+        Assert.Equal(3, IO.File.ReadAllLines(file).Length)
         Assert.StartsWith("9876500001,,first,", IO.File.ReadAllLines(file)(1))
+        Assert.StartsWith("9876500002,,""Yes, at """"six"""""",", IO.File.ReadAllLines(file)(2))
         f.Close()
     End Sub
 
