@@ -242,6 +242,7 @@ Public Class frmFailure
 
                         SyncLock GNo
                             trans = con1.BeginTransaction(IsolationLevel.ReadCommitted)
+                            Try
 
                             ' The number is taken inside the lock and the transaction, together
                             ' with the insert that uses it.
@@ -257,6 +258,10 @@ Public Class frmFailure
                             com.Parameters.AddWithValue("@channel", chnl)
                             com.ExecuteNonQuery()
                             trans.Commit()
+                            Catch
+                                trans.Rollback()
+                                Throw
+                            End Try
                         End SyncLock
                     Else
                         If MobileFormat = "International" Then
@@ -628,6 +633,7 @@ Public Class frmFailure
             If ThruInternet = False Then
                 SyncLock GNo
                     trans = con1.BeginTransaction(IsolationLevel.ReadCommitted)
+                    Try
 
                     ono = FindNextANo("outbox")
 
@@ -638,6 +644,10 @@ Public Class frmFailure
                     com.Parameters.AddWithValue("@channel", chnl)
                     com.ExecuteNonQuery()
                     trans.Commit()
+                    Catch
+                        trans.Rollback()
+                        Throw
+                    End Try
                 End SyncLock
 
             Else
