@@ -482,11 +482,11 @@ Public Class frmFailure
             End If
             ' One day is added to the To date so that times during that day fall inside the range.
             ' For example, From 1/5 To 1/5 searches between 1/5 and 1/6.
-            expquery = expquery & " CreateddtTime between #" & CStr(CDate(txtdtfrom.Text)) & "# and  #" & DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)) & "# "
-            query = query & " CreateddtTime between #" & CStr(CDate(txtdtfrom.Text)) & "# and  #" & DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)) & "# "
-            ' Dates inside # literals are read month first, so the count query formats them as
-            ' M/d/yyyy.
-            cntquery = cntquery & " CreateddtTime between #" & Format(CDate(txtdtfrom.Text), "M/d/yyyy") & "# and  #" & Format(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)), "M/d/yyyy") & "# "
+            expquery = expquery & " CreateddtTime between #" & JetDate(CDate(txtdtfrom.Text)) & "# and  #" & JetDate(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text))) & "# "
+            query = query & " CreateddtTime between #" & JetDate(CDate(txtdtfrom.Text)) & "# and  #" & JetDate(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text))) & "# "
+            ' Dates inside # literals are read month first, so all three queries write them with
+            ' JetDate.
+            cntquery = cntquery & " CreateddtTime between #" & JetDate(CDate(txtdtfrom.Text)) & "# and  #" & JetDate(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text))) & "# "
             flag = True
         End If
         If Not txtmobile.Text = "" Then

@@ -117,7 +117,7 @@ Public Class frmIMEIDetail
                 query = query & " and "
             End If
             flag = True
-            query = query & "curdate>=#" & txtfrom.Text.Replace("#", "") & "# and curdate<=#" & txtto.Text.Replace("#", "") & "# "
+            query = query & "curdate>=#" & JetDate(CDate(txtfrom.Text)) & "# and curdate<=#" & JetDate(CDate(txtto.Text)) & "# "
         End If
         If cmbimei.Text <> "" Then
 

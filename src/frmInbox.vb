@@ -379,9 +379,9 @@ Public Class frmInbox
             ' The To date is pushed forward one day so that every message on that day falls before
             ' the upper bound. To 18 June becomes 19 June 00:00. CDate throws if either box does
             ' not hold a date.
-            expquery = expquery & " CreateddtTime between #" & CDate(txtdtfrom.Text) & "# and  #" & DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)) & "# "
-            query = query & " CreateddtTime between #" & CDate(txtdtfrom.Text) & "# and  #" & DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)) & "# "
-            cntquery = cntquery & " CreateddtTime between #" & CDate(txtdtfrom.Text) & "# and  #" & DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)) & "# "
+            expquery = expquery & " CreateddtTime between #" & JetDate(CDate(txtdtfrom.Text)) & "# and  #" & JetDate(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text))) & "# "
+            query = query & " CreateddtTime between #" & JetDate(CDate(txtdtfrom.Text)) & "# and  #" & JetDate(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text))) & "# "
+            cntquery = cntquery & " CreateddtTime between #" & JetDate(CDate(txtdtfrom.Text)) & "# and  #" & JetDate(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text))) & "# "
             flag = True
         End If
         If txtmobile.Text <> "" Then

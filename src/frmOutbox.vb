@@ -397,12 +397,11 @@ Public Class frmOutbox
                 cntquery = cntquery & " and "
             End If
             ' The upper bound is the To date plus one day, so messages from any time on the To
-            ' date are included. For example, To = 18 June gives an upper bound of #19 June#. "#"
-            ' is removed from the From text so it cannot end the date literal early. CDate throws
-            ' if txtdtto is not a date.
-            expquery = expquery & " CreateddtTime between #" & Replace(txtdtfrom.Text, "#", "") & "# and  #" & DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)) & "# "
-            query = query & " CreateddtTime between #" & Replace(txtdtfrom.Text, "#", "") & "# and  #" & DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)) & "# "
-            cntquery = cntquery & " CreateddtTime between #" & Replace(txtdtfrom.Text, "#", "") & "# and  #" & DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text)) & "# "
+            ' date are included. For example, To = 18 June gives an upper bound of #19 June#. CDate
+            ' throws if either box does not hold a date.
+            expquery = expquery & " CreateddtTime between #" & JetDate(CDate(txtdtfrom.Text)) & "# and  #" & JetDate(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text))) & "# "
+            query = query & " CreateddtTime between #" & JetDate(CDate(txtdtfrom.Text)) & "# and  #" & JetDate(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text))) & "# "
+            cntquery = cntquery & " CreateddtTime between #" & JetDate(CDate(txtdtfrom.Text)) & "# and  #" & JetDate(DateAdd(DateInterval.Day, 1, CDate(txtdtto.Text))) & "# "
             flag = True
         End If
         If txtmobile.Text <> "" Then

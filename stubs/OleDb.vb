@@ -266,8 +266,8 @@ Namespace Global.System.Data.OleDb
             s = Regex.Replace(s, "\blcase\s*\(", "lower(", RegexOptions.IgnoreCase)
             s = Regex.Replace(s, "\bformat\s*\(\s*([\w\.\[\]]+)\s*," & "\s*" & Mark & "(\d+)" & Mark & "\s*\)\s*=\s*" & Mark & "(\d+)" & Mark, _
                 Function(m As Match) "date(" & m.Groups(1).Value & ")=" & newLit(ParseDate(lit1(m.Groups(3).Value)).ToString("yyyy-MM-dd")), RegexOptions.IgnoreCase)
-            s = Regex.Replace(s, "\blike\s+#([^#]+)#", Function(m As Match) "= " & newLit(ParseDate(m.Groups(1).Value).ToString(Iso)), RegexOptions.IgnoreCase)
-            s = Regex.Replace(s, "#([^#]+)#", Function(m As Match) newLit(ParseDate(m.Groups(1).Value).ToString(Iso)))
+            s = Regex.Replace(s, "\blike\s+#([^#]+)#", Function(m As Match) "= " & newLit(ParseDate(m.Groups(1).Value, CultureInfo.InvariantCulture).ToString(Iso)), RegexOptions.IgnoreCase)
+            s = Regex.Replace(s, "#([^#]+)#", Function(m As Match) newLit(ParseDate(m.Groups(1).Value, CultureInfo.InvariantCulture).ToString(Iso)))
             s = Regex.Replace(s, "\[\s*(select\b[^\]]*?);?\s*\]\.", "($1)", RegexOptions.IgnoreCase)
             ' 3. TOP n becomes LIMIT n at the end of its own select (inner selects first).
             Dim tops As MatchCollection = Regex.Matches(s, "\bselect\s+top\s+(-?\d+)\s", RegexOptions.IgnoreCase)
@@ -318,8 +318,9 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>Date text as VB writes it (current culture); a time alone lies on 1899-12-30 as in Jet.</summary>
-        Function ParseDate(ByVal text As String) As Date
-            Dim d As Date = Date.Parse(text.Trim(), CultureInfo.CurrentCulture, DateTimeStyles.NoCurrentDateDefault)
+        ''' <summary>Text compared with Format(..) is in the regional settings; a #...# literal, as Jet reads it, is month first.</summary>
+        Function ParseDate(ByVal text As String, Optional ByVal culture As CultureInfo = Nothing) As Date
+            Dim d As Date = Date.Parse(text.Trim(), If(culture, CultureInfo.CurrentCulture), DateTimeStyles.NoCurrentDateDefault)
             If d.Date = Date.MinValue Then d = New Date(1899, 12, 30).Add(d.TimeOfDay)
             Return d
         End Function

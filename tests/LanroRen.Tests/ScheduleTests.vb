@@ -41,4 +41,21 @@ Public Class ScheduleTests
         Assert.False(StartSchedule)
         f.Close()
     End Sub
+
+    <Fact>
+    Sub PauseFindsTheRowOnDayFirstRegionalSettings()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Schedule("9876500001", New Date(Now.Year + 1, 3, 5, 10, 0, 0))
+            Dim f As New frmSchedule
+            Open(f)
+            f.lsvschedule.Items(0).Checked = True
+            f.pausetool.PerformClick()
+            Assert.Equal("Pause", Scalar("select status from schedulesms"))
+            f.Close()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
 End Class
