@@ -333,7 +333,7 @@ Partial Public Class frmReadFromWeb
 
     Public Function LoginStatus(ByVal username, ByVal password, ByVal mobileid) As String
         newurl = "http://www.sms-gateway.example:8080/BlackBerryWebSMS/Mobilelogin.jsp"
-        logindata = "username=" + Uri.EscapeDataString(CStr(username)) + "&password=" + Uri.EscapeDataString(CStr(password)) + "&pinid=" + Uri.EscapeDataString(CStr(mobileid))
+        logindata = "username=" + Uri.EscapeDataString(username) + "&password=" + Uri.EscapeDataString(password) + "&pinid=" + Uri.EscapeDataString(mobileid)
         'Convert logindata string into bytes array
         Dim byteArray() As Byte
         Dim encoding As New System.Text.ASCIIEncoding
