@@ -381,12 +381,14 @@ Public Class frmSchedule
 
         WbXL.Save()
         WbXL.Close()
-        WbXL = Nothing
-        Finally
+        Catch
             If WbXL IsNot Nothing Then WbXL.Close(False)
+            Throw
+        Finally
             ApXL.Quit()
         End Try
         WsXL = Nothing
+        WbXL = Nothing
         ApXL = Nothing
     End Sub
 
