@@ -127,9 +127,10 @@ Public Class DirOutboxClass
                                     trans.Commit()
 
                                 Catch ex As Exception
-                                    ' A failed insert is rolled back, but the file is still
-                                    ' deleted below, so that message is not retried.
+                                    ' A failed insert is rolled back and the file is kept, so
+                                    ' the message is tried again on a later pass.
                                     trans.Rollback()
+                                    Continue For
                                 End Try
                             End SyncLock
                             f.Delete()
@@ -185,6 +186,7 @@ Public Class DirOutboxClass
 
                                 Catch ex As Exception
                                     trans.Rollback()
+                                    Continue For
                                 End Try
                             End SyncLock
                             f.Delete()
