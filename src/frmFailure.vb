@@ -26,7 +26,8 @@ Public Class frmFailure
     Private Sub frmFailure_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.WindowState = FormWindowState.Maximized
 
-        com = New OleDbCommand("select count(*) from notsend", con)
+        ' The pages hold today's rows alone, so they are counted alone.
+        com = New OleDbCommand("select count(*) from notsend where Format (createddttime, 'Short Date') ='" & Now.Date.ToShortDateString & "'", con)
         totrow = CType(com.ExecuteScalar, Integer)
         pgnum = 1
 
@@ -38,11 +39,11 @@ Public Class frmFailure
             totpg = Fix(totrow / FailCount)
         End If
         ShowGridView()
-        If count > 0 Then
-            If count >= FailCount Then
+        If totrow > 0 Then
+            If totrow >= FailCount Then
                 lblrec.Text = "1 To & " & pgnum * FailCount
             Else
-                lblrec.Text = "1 To & " & count
+                lblrec.Text = "1 To & " & totrow
             End If
         End If
 
@@ -94,8 +95,8 @@ Public Class frmFailure
             End While
             dr.Close()
 
-            ' count always holds the whole table's size, used for the MDI button caption and the
-            ' paging labels. lblcnt, below, uses cntquery and so reflects the current filter. The
+            ' count always holds the whole table's size, used for the MDI button caption and Show
+            ' All's label. lblcnt, below, uses cntquery and so reflects the current filter. The
             ' reply and forward handlers also overwrite count.
             com = New OleDbCommand("select count(*) from NotSend", con)
             count = CType(com.ExecuteScalar(), Integer)
@@ -549,10 +550,10 @@ Public Class frmFailure
     Private Sub cmdfirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdfirst.Click
         pgnum = 1
 
-        If count >= FailCount Then
+        If totrow >= FailCount Then
             lblrec.Text = "1 To & " & pgnum * FailCount
         Else
-            lblrec.Text = "1 To & " & count
+            lblrec.Text = "1 To & " & totrow
         End If
 
         query = "select top " & CStr(FailCount) & " * from NotSend where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono DESC"
@@ -582,7 +583,7 @@ Public Class frmFailure
             pgnum = pgnum + 1
             If pgnum = totpg Then
                 If pgnum = totpg Then
-                    lblrec.Text = (pgnum - 1) * FailCount + 1 & " To & " & count
+                    lblrec.Text = (pgnum - 1) * FailCount + 1 & " To & " & totrow
                 Else
                     lblrec.Text = (pgnum - 1) * FailCount + 1 & " To & " & pgnum * FailCount
                 End If
@@ -592,7 +593,7 @@ Public Class frmFailure
                 query = "select top " & FailCount & " * from NotSend where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' and autono not in (select top " & (pgnum - 1) * FailCount & " autono from NotSend where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono DESC) order by autono DESC"
             ElseIf pgnum < totpg Then
                 If pgnum = totpg Then
-                    lblrec.Text = (pgnum - 1) * FailCount + 1 & " To & " & count
+                    lblrec.Text = (pgnum - 1) * FailCount + 1 & " To & " & totrow
                 Else
                     lblrec.Text = (pgnum - 1) * FailCount + 1 & " To & " & pgnum * FailCount
                 End If
@@ -603,10 +604,10 @@ Public Class frmFailure
     End Sub
     Private Sub cmdlast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdlast.Click
         pgnum = totpg
-        If count >= FailCount Then
-            lblrec.Text = (pgnum - 1) * FailCount + 1 & " To & " & count
+        If totrow >= FailCount Then
+            lblrec.Text = (pgnum - 1) * FailCount + 1 & " To & " & totrow
         Else
-            lblrec.Text = "1 To & " & count
+            lblrec.Text = "1 To & " & totrow
         End If
         ' The same query as the last branch of cmdnext; with one page or none, the first page's.
         If pgnum > 1 Then

@@ -18,7 +18,8 @@ Public Class frmInbox
     Private Sub frmInbox_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.WindowState = FormWindowState.Maximized
         FillChannel()
-        com = New OleDbCommand("select count(*) from Received", con)
+        ' The pages hold today's rows alone, so they are counted alone.
+        com = New OleDbCommand("select count(*) from Received where Format (createddttime, 'Short Date') ='" & Now.Date.ToShortDateString & "'", con)
         totrow = CInt(com.ExecuteScalar())
         pgnum = 1
         If totrow Mod InCount > 0 Then
@@ -30,11 +31,11 @@ Public Class frmInbox
         End If
 
         ShowGridView()
-        If (count > 0) Then
-            If count >= InCount Then
+        If (totrow > 0) Then
+            If totrow >= InCount Then
                 lblrec.Text = "1 To & " & (pgnum * InCount)
             Else
-                lblrec.Text = "1 To & " & count
+                lblrec.Text = "1 To & " & totrow
             End If
         End If
     End Sub
@@ -531,10 +532,10 @@ Public Class frmInbox
 
     Private Sub cmdfirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdfirst.Click
         pgnum = 1
-        If count >= InCount Then
+        If totrow >= InCount Then
             lblrec.Text = "1 To & " & (pgnum * InCount)
         Else
-            lblrec.Text = "1 To & " & count
+            lblrec.Text = "1 To & " & totrow
         End If
 
         query = "select top " & InCount & " * from Received where Format (createddttime, 'Short Date') ='" & Now.Date & "' order by autono DESC"
@@ -545,7 +546,7 @@ Public Class frmInbox
         If pgnum > 1 Then
             pgnum -= 1
             If pgnum = totpg Then
-                lblrec.Text = (((pgnum - 1) * InCount) + 1) & " To & " & count
+                lblrec.Text = (((pgnum - 1) * InCount) + 1) & " To & " & totrow
             Else
                 lblrec.Text = ((pgnum - 1) * InCount) + 1 & " To & " & pgnum * InCount
             End If
@@ -564,7 +565,7 @@ Public Class frmInbox
             pgnum += 1
             If pgnum = totpg Then
                 If pgnum = totpg Then
-                    lblrec.Text = (((pgnum - 1) * InCount) + 1) & " To & " & count
+                    lblrec.Text = (((pgnum - 1) * InCount) + 1) & " To & " & totrow
                 Else
                     lblrec.Text = ((pgnum - 1) * InCount) + 1 & " To & " & pgnum * InCount
                 End If
@@ -574,7 +575,7 @@ Public Class frmInbox
                 query = "select top " & InCount & " * from Received where Format (createddttime, 'Short Date') ='" & Now.Date & "' and autono not in (select top " & (pgnum - 1) * InCount & " autono from Received where Format (createddttime, 'Short Date') ='" & Now.Date & "' order by autono DESC) order by autono DESC"
             ElseIf pgnum < totpg Then
                 If pgnum = totpg Then
-                    lblrec.Text = (((pgnum - 1) * InCount) + 1) & " To & " & count
+                    lblrec.Text = (((pgnum - 1) * InCount) + 1) & " To & " & totrow
                 Else
                     lblrec.Text = ((pgnum - 1) * InCount) + 1 & " To & " & pgnum * InCount
                 End If
@@ -587,10 +588,10 @@ Public Class frmInbox
 
     Private Sub cmdlast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdlast.Click
         pgnum = totpg
-        If count >= InCount Then
-            lblrec.Text = (((pgnum - 1) * InCount) + 1) & " To & " & count
+        If totrow >= InCount Then
+            lblrec.Text = (((pgnum - 1) * InCount) + 1) & " To & " & totrow
         Else
-            lblrec.Text = "1 To & " & count
+            lblrec.Text = "1 To & " & totrow
         End If
         ' This is the same query as the last branch of cmdnext, with pgnum forced to totpg; with
         ' one page or none it is the first page's query. totpg comes from Activated.

@@ -21,8 +21,8 @@ Public Class frmOutbox
         Me.WindowState = FormWindowState.Maximized
         FillChannel()
 
-        com = New OleDbCommand("select count(*) from outbox", con)
-        ' Counts the whole outbox table, not only the rows the current query shows.
+        com = New OleDbCommand("select count(*) from outbox where Format (createddttime, 'Short Date') ='" & Now.Date.ToShortDateString & "'", con)
+        ' Counts today's rows, the rows the pages show.
         totrow = com.ExecuteScalar
         pgnum = 1
         ' This rounds the page count up. For example, with 45 rows and OutCount 20, 45 Mod 20 = 5,
@@ -34,11 +34,11 @@ Public Class frmOutbox
         End If
 
         ShowGridView()
-        If count > 0 Then
-            If count >= OutCount Then
+        If totrow > 0 Then
+            If totrow >= OutCount Then
                 lblrec.Text = "1 To & " & pgnum * OutCount
             Else
-                lblrec.Text = "1 To & " & count
+                lblrec.Text = "1 To & " & totrow
             End If
         End If
     End Sub
@@ -86,8 +86,8 @@ Public Class frmOutbox
             End While
             dr.Close()
             com = New OleDbCommand("select count(*) from Outbox", con)
-            ' This is the total for the whole table. It drives the MDI caption and lblrec, not the
-            ' number of grid rows.
+            ' This is the total for the whole table. It drives the MDI caption and Show All's
+            ' lblrec, not the number of grid rows.
             count = com.ExecuteScalar
             If count <> 0 Then
                 ObjMDI.cmdoutbox.Text = "Outbox" & " (" & count & ")"
@@ -476,10 +476,10 @@ Public Class frmOutbox
 
     Private Sub cmdfirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdfirst.Click
         pgnum = 1
-        If count >= OutCount Then
+        If totrow >= OutCount Then
             lblrec.Text = "1 To & " & pgnum * OutCount
         Else
-            lblrec.Text = "1 To & " & count
+            lblrec.Text = "1 To & " & totrow
         End If
 
         query = "select top " & OutCount & " * from outbox where Format (CreatedDtTime, 'Short Date') ='" & Now.Date & "' order by autono DESC"
@@ -505,7 +505,7 @@ Public Class frmOutbox
             pgnum = pgnum + 1
             If pgnum = totpg Then
                 If pgnum = totpg Then
-                    lblrec.Text = ((pgnum - 1) * OutCount + 1 & " To & " & count)
+                    lblrec.Text = ((pgnum - 1) * OutCount + 1 & " To & " & totrow)
                 Else
                     lblrec.Text = ((pgnum - 1) * OutCount + 1 & " To & " & (pgnum) * OutCount)
                 End If
@@ -517,7 +517,7 @@ Public Class frmOutbox
 
                 If pgnum = totpg Then
 
-                    lblrec.Text = ((pgnum - 1) * OutCount + 1 & " To & " & count)
+                    lblrec.Text = ((pgnum - 1) * OutCount + 1 & " To & " & totrow)
                 Else
                     lblrec.Text = ((pgnum - 1) * OutCount + 1 & " To & " & (pgnum) * OutCount)
                 End If
@@ -529,10 +529,10 @@ Public Class frmOutbox
 
     Private Sub cmdlast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdlast.Click
         pgnum = totpg
-        If count >= OutCount Then
-            lblrec.Text = ((pgnum - 1) * OutCount + 1 & " To & " & count)
+        If totrow >= OutCount Then
+            lblrec.Text = ((pgnum - 1) * OutCount + 1 & " To & " & totrow)
         Else
-            lblrec.Text = "1 To & " & count
+            lblrec.Text = "1 To & " & totrow
         End If
         ' This is the same query as the last branch of cmdnext, with pgnum forced to totpg; with
         ' one page or none it is the first page's query.

@@ -24,17 +24,41 @@ Public Class DatabaseTests
 
     <Fact>
     Sub InboxPagingShowsTheSecondPage()
-        For i As Integer = 1 To 5
+        For i As Integer = 1 To 6
             AddReceived(i, "98765" & i, Now.Date.AddMinutes(i))
         Next
+        AddReceived(7, "987657", Now.AddDays(-1))
         InCount = 2
         Dim f As New frmInbox
         Open(f)
         f.cmdnext.PerformClick()
         Assert.Equal(2, f.dgvInbox.Rows.Count)
-        Assert.Equal(CObj(CLng(2)), f.dgvInbox.Item(1, 0).Value)
-        Assert.Equal(CObj(CLng(3)), f.dgvInbox.Item(1, 1).Value)
+        Assert.Equal(CObj(CLng(3)), f.dgvInbox.Item(1, 0).Value)
+        Assert.Equal(CObj(CLng(4)), f.dgvInbox.Item(1, 1).Value)
+        f.cmdlast.PerformClick()
+        Assert.Equal(2, f.dgvInbox.Rows.Count)
+        Assert.Equal("5 To & 6", f.lblrec.Text)
         f.Close()
+    End Sub
+
+    <Fact>
+    Sub OutboxAndFailurePagesCountOnlyTodaysRows()
+        For i As Integer = 1 To 5
+            Exec("insert into outbox values(?,'1','a',?,'Any',50,'Pending',0)", i, If(i < 3, Now.AddDays(-1), Now))
+            Exec("insert into notsend values(?,'1','a',?,'Any','Channel1')", i, If(i < 3, Now.AddDays(-1), Now))
+        Next
+        OutCount = 2 : FailCount = 2
+        Dim o As New frmOutbox
+        Open(o)
+        o.cmdlast.PerformClick()
+        Assert.Equal(1, o.dgvOutbox.Rows.Count)
+        Assert.Equal("3 To & 3", o.lblrec.Text)
+        Dim f As New frmFailure
+        Open(f)
+        f.cmdlast.PerformClick()
+        Assert.Equal(1, f.dgvFailure.Rows.Count)
+        Assert.Equal("3 To & 3", f.lblrec.Text)
+        o.Close() : f.Close()
     End Sub
 
     <Fact>
