@@ -523,10 +523,13 @@ Public Class frmFailure
                 expquery = expquery & " and "
                 cntquery = cntquery & " and "
             End If
-            ' The channel filter compares against ProcessChnl, not Channel.
-            expquery = expquery & " ProcessChnl ='" & Replace(cmbchannel.Text, "'", "''") & "' "
-            query = query & " ProcessChnl ='" & Replace(cmbchannel.Text, "'", "''") & "' "
-            cntquery = cntquery & " ProcessChnl ='" & Replace(cmbchannel.Text, "'", "''") & "' "
+            ' The channel filter compares against ProcessChnl, not Channel. ProcessChnl holds the
+            ' line that tried the message, so "Any" matches every line.
+            str = " ProcessChnl ='" & Replace(cmbchannel.Text, "'", "''") & "' "
+            If cmbchannel.Text = "Any" Then str = " ProcessChnl like '%' "
+            expquery = expquery & str
+            query = query & str
+            cntquery = cntquery & str
 
             flag = True
         End If
@@ -811,6 +814,9 @@ lp:
             ShowGridView()
 
         Catch ex As Exception
+            ' The rows left stay in Notsend for the next tick.
+            If dr1 IsNot Nothing AndAlso Not dr1.IsClosed Then dr1.Close()
+            ObjMDI.StatusStrip.Items(0).Text = ex.Message
         End Try
     End Sub
 End Class

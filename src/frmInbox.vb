@@ -410,17 +410,19 @@ Public Class frmInbox
             flag = True
         End If
 
-        ' The chosen channel text, including "Any", is matched literally against the channel
-        ' column.
+        ' The chosen channel text is matched literally against the channel column. A received row
+        ' holds the channel of the line that took it, so "Any" matches every channel.
         If cmbchannel.Text <> "" Then
             If flag = True Then
                 query = query & " and "
                 expquery = expquery & " and "
                 cntquery = cntquery & " and "
             End If
-            expquery = expquery & " channel ='" & cmbchannel.Text.Replace("'", "''") & "' "
-            query = query & " channel ='" & cmbchannel.Text.Replace("'", "''") & "' "
-            cntquery = cntquery & " channel ='" & cmbchannel.Text.Replace("'", "''") & "' "
+            str = " channel ='" & cmbchannel.Text.Replace("'", "''") & "' "
+            If cmbchannel.Text = "Any" Then str = " channel like '%' "
+            expquery = expquery & str
+            query = query & str
+            cntquery = cntquery & str
             flag = True
         End If
         ' The count query gets no ordering because it only returns one value.
@@ -691,7 +693,7 @@ Public Class frmInbox
         ' Every tick, which is every 5000 ms, goes back to today's first page and replaces any
         ' search or page on show.
         query = "select top " & InCount & " * from Received where Format (createddttime, 'Short Date') ='" & Now.Date.ToShortDateString & "' order by autono DESC"
-        expquery = "select MobileNo,PersonName,Message,CreateddtTime,Channel,[Read] from Received order by autono DESC"
+        expquery = "select MobileNo,PersonName,Message,CreateddtTime,Channel,[Read],SentTime from Received order by autono DESC"
         cntquery = "select count(*) from Received"
         ShowGridView()
     End Sub

@@ -43,6 +43,10 @@ Public Class MessageWindowTests
         Dim f As New frmInbox
         Open(f)
         f.serachtool.PerformClick()
+        f.cmbchannel.Text = "Any"
+        f.cmdsearch.PerformClick()
+        Assert.Equal(2, f.dgvInbox.Rows.Count)
+        f.serachtool.PerformClick()
         f.txtmobile.Text = "500002"
         f.cmdsearch.PerformClick()
         Assert.Equal(1, f.dgvInbox.Rows.Count)
@@ -63,10 +67,12 @@ Public Class MessageWindowTests
         AddReceived("9876500001", "first", Now)
         Dim f As New frmInbox
         Open(f)
+        GetType(Windows.Forms.Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Timer1, New Object() {EventArgs.Empty})
         AnswerFile(f.SaveFileDialog1, file)
         f.exporttool.PerformClick()
         Assert.Equal(3, IO.File.ReadAllLines(file).Length)
         Assert.StartsWith("9876500001,,first,", IO.File.ReadAllLines(file)(1))
+        Assert.EndsWith(",False,", IO.File.ReadAllLines(file)(1))
         Assert.StartsWith("9876500002,,""Yes, at """"six"""""",", IO.File.ReadAllLines(file)(2))
         f.Close()
     End Sub
@@ -77,6 +83,10 @@ Public Class MessageWindowTests
         Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('NOTAPHONE123','again',?,'Channel1','Channel1')", Now)
         Dim f As New frmFailure
         Open(f)
+        f.serachtool.PerformClick()
+        f.cmbchannel.Text = "Any"
+        f.cmdsearch.PerformClick()
+        Assert.Equal(2, f.dgvFailure.Rows.Count)
         f.dgvFailure.Item(0, 0).Value = True
         f.resendtool.PerformClick()
         Assert.Equal("first", Scalar("select message from notsend"))

@@ -70,6 +70,16 @@ Public Class SettingsTests
         f.ResendAllTool.PerformClick()
         Assert.Equal(CLng(0), Scalar("select count(*) from notsend"))
         Assert.Equal({"919876500002" & vbTab & "two", "919876500001" & vbTab & "one"}, File.ReadAllLines(Path.Combine(folder, "sent.txt")))
+        Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('9876500003','three',?,'Any','Channel1')", Now)
+        f.Timer1.Start()
+        Assert.True(WaitFor(Function() CLng(Scalar("select count(*) from notsend")) = 0))
+        Assert.Equal(3, File.ReadAllLines(Path.Combine(folder, "sent.txt")).Length)
+        GatewayURL = "http://sms-gateway.example:8080/nothing.aspx"
+        Exec("insert into notsend(MobileNo, Message, CreatedDtTime, Channel, ProcessChnl) values('9876500004','four',?,'Any','Channel1')", Now)
+        Assert.True(WaitFor(Function() ObjMDI.StatusStrip.Items(0).Text.Contains("404")))
+        f.Timer1.Stop()
+        Assert.True(dr1.IsClosed)
+        Assert.Equal("four", Scalar("select message from notsend"))
         f.Close()
     End Sub
 
